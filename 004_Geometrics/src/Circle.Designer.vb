@@ -1,0 +1,144 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Circle
+    Inherits System.Windows.Forms.UserControl
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.diameter = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.radius = New System.Windows.Forms.TextBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.circumference = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.area = New System.Windows.Forms.TextBox
+        Me.Command1 = New System.Windows.Forms.Button
+        Me.Command2 = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(24, 27)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(90, 17)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Diameter"
+        '
+        'diameter
+        '
+        Me.diameter.AcceptsReturn = True
+        Me.diameter.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.diameter.Location = New System.Drawing.Point(120, 24)
+        Me.diameter.Name = "diameter"
+        Me.diameter.Size = New System.Drawing.Size(97, 20)
+        Me.diameter.TabIndex = 1
+        '
+        'Label2
+        '
+        Me.Label2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(24, 59)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(90, 17)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "Radius"
+        '
+        'radius
+        '
+        Me.radius.AcceptsReturn = True
+        Me.radius.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radius.Location = New System.Drawing.Point(120, 56)
+        Me.radius.Name = "radius"
+        Me.radius.Size = New System.Drawing.Size(97, 20)
+        Me.radius.TabIndex = 3
+        '
+        'Label3
+        '
+        Me.Label3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(24, 91)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(90, 17)
+        Me.Label3.TabIndex = 4
+        Me.Label3.Text = "Circumference"
+        '
+        'circumference
+        '
+        Me.circumference.AcceptsReturn = True
+        Me.circumference.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.circumference.Location = New System.Drawing.Point(120, 88)
+        Me.circumference.Name = "circumference"
+        Me.circumference.Size = New System.Drawing.Size(97, 20)
+        Me.circumference.TabIndex = 5
+        '
+        'Label4
+        '
+        Me.Label4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(24, 123)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(90, 17)
+        Me.Label4.TabIndex = 6
+        Me.Label4.Text = "Area"
+        '
+        'area
+        '
+        Me.area.AcceptsReturn = True
+        Me.area.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.area.Location = New System.Drawing.Point(120, 120)
+        Me.area.Name = "area"
+        Me.area.Size = New System.Drawing.Size(97, 20)
+        Me.area.TabIndex = 7
+        '
+        'Command1
+        '
+        Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command1.Location = New System.Drawing.Point(24, 160)
+        Me.Command1.Name = "Command1"
+        Me.Command1.Size = New System.Drawing.Size(153, 33)
+        Me.Command1.TabIndex = 8
+        Me.Command1.Text = "Compute"
+        Me.Command1.UseVisualStyleBackColor = True
+        '
+        'Command2
+        '
+        Me.Command2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Command2.Location = New System.Drawing.Point(200, 164)
+        Me.Command2.Name = "Command2"
+        Me.Command2.Size = New System.Drawing.Size(73, 25)
+        Me.Command2.TabIndex = 9
+        Me.Command2.Text = "Clear &Fields"
+        Me.Command2.UseVisualStyleBackColor = True
+        '
+        'Circle
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.diameter)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.radius)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.circumference)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.area)
+        Me.Controls.Add(Me.Command1)
+        Me.Controls.Add(Me.Command2)
+        Me.Name = "Circle"
+        Me.Size = New System.Drawing.Size(495, 270)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents diameter As System.Windows.Forms.TextBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents radius As System.Windows.Forms.TextBox
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents circumference As System.Windows.Forms.TextBox
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents area As System.Windows.Forms.TextBox
+    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents Command2 As System.Windows.Forms.Button
+End Class
