@@ -60,17 +60,23 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs action, closing each modal window it opens, and returns the texts those windows
-    ''' showed.
+    ''' Runs action, answering the modal windows it opens in turn with answers and closing any
+    ''' further ones, and returns the texts those windows showed.
     ''' </summary>
-    Function Modals(ByVal action As Action) As String
+    Function Modals(ByVal action As Action, ByVal ParamArray answers() As DialogResult) As String
         Dim seen As New Text.StringBuilder
+        Dim answered As New List(Of Form)
         Using watch As New Timer With {.Interval = 100}
             AddHandler watch.Tick,
                 Sub()
                     For Each window As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                        If window.Modal Then
+                        If Not window.Modal Then Continue For
+                        If Not answered.Contains(window) Then
                             seen.AppendLine(Texts(window))
+                            answered.Add(window)
+                            If answered.Count <= answers.Length Then window.DialogResult = answers(answered.Count - 1)
+                        ElseIf answered.IndexOf(window) >= answers.Length Then
+                            ' Closed a tick after it was seen, once it has drawn itself.
                             window.Close()
                         End If
                     Next

@@ -1,0 +1,36 @@
+Public Class PrintTests
+    ''' <summary>
+    ''' Page setup, then the preview question: Yes shows the report in the preview (closed here),
+    ''' No prints it through the print dialog. The report has been drawn when a PrintPage handler
+    ''' added after the calculator's own is reached.
+    ''' </summary>
+    <Theory>
+    <InlineData("Geometric", "frmGeo", "Trangle1", "btnPrint", DialogResult.Yes)>
+    <InlineData("Geometric", "frmGeo", "Trangle1", "btnPrint", DialogResult.No)>
+    <InlineData("Gear", "frmGear", "Spur1", "cmd_Print", DialogResult.Yes)>
+    <InlineData("Gear", "frmGear", "Helical1", "cmdPrint", DialogResult.Yes)>
+    <InlineData("weight", "frm_Weight", "Rect1", "btnPrint", DialogResult.Yes)>
+    <InlineData("weight", "frm_Weight", "Round1", "btnPrint", DialogResult.Yes)>
+    <InlineData("weight", "frm_Weight", "Tube1", "btnPrint", DialogResult.Yes)>
+    <InlineData("weight", "frm_Weight", "Sphere1", "btnPrint", DialogResult.Yes)>
+    <InlineData("weight", "frm_Weight", "HollowSphere1", "btnPrint", DialogResult.Yes)>
+    <InlineData("weight", "frm_Weight", "Cone1", "btnPrint", DialogResult.Yes)>
+    Public Sub PrintDrawsTheReport(ByVal launcherButton As String, ByVal window As String, ByVal calculator As String, ByVal print As String, ByVal preview As DialogResult)
+        Dim report As Control = Ui.Tab(Open(Find(Of Button)(Launcher(), launcherButton), window), calculator)
+        Dim document As Drawing.Printing.PrintDocument = CType(report.GetType().GetProperty("PrintDocument1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(report), Drawing.Printing.PrintDocument)
+        Dim drawn As Integer = 0
+        Dim counter As Drawing.Printing.PrintPageEventHandler = Sub() drawn += 1
+        AddHandler document.PrintPage, counter
+        Try
+            ' The print dialog, after No, is answered OK; the preview is closed.
+            Dim answers() As DialogResult = {DialogResult.OK, preview, DialogResult.OK}
+            Dim shown As String = Modals(Sub() Find(Of Button)(report, print).PerformClick(), answers.Take(If(preview = DialogResult.No, 3, 2)).ToArray())
+
+            Assert.Contains("Do you what to Preview the document?", shown)
+            Assert.DoesNotContain("   at ", shown)
+            Assert.NotEqual(0, drawn)
+        Finally
+            RemoveHandler document.PrintPage, counter
+        End Try
+    End Sub
+End Class
