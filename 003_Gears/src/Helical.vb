@@ -250,8 +250,10 @@ Public Class Helical
         rectMainHeight = nTotalWidth - nBottomOfHeaderRect
         rectHeadHeight = nWidth - leftMargin
         ' the header area...
-        nHeaderHeight = _headerFont.GetHeight(e.Graphics)
-        nSingleLineHeight = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        nHeaderHeight = _headerFont.GetHeight()
+        nSingleLineHeight = _bodyFont.GetHeight()
 
         ' rectangle for the header
         Dim rectHeader As New System.Drawing.RectangleF(leftMargin, nBottomOfHeaderRect, rectHeadHeight, nHeaderHeight)
@@ -366,7 +368,9 @@ Public Class Helical
         Dim format As New StringFormat
         format.Alignment = StringAlignment.Center
         format.LineAlignment = StringAlignment.Center
-        g.DrawString(t, f, b, rect, format)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), format)
     End Sub
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
         Return topMargin + (currentLine * fontHeight)

@@ -178,7 +178,9 @@ Public Class Spur
         Dim stringFmt As New StringFormat()
         stringFmt.Alignment = StringAlignment.Center
         stringFmt.LineAlignment = StringAlignment.Center
-        g.DrawString(t, f, b, rect, stringFmt)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), stringFmt)
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
@@ -269,8 +271,10 @@ Public Class Spur
         usableHeight = bottomMargin - topMargin
         usableWidth = rightMargin - leftMargin
 
-        headerFontHeight = _headerFont.GetHeight(e.Graphics)
-        bodyFontHeight = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        headerFontHeight = _headerFont.GetHeight()
+        bodyFontHeight = _bodyFont.GetHeight()
 
         headerRect = New RectangleF(leftMargin, topMargin, usableWidth, headerFontHeight)
         bodyRect = New RectangleF(leftMargin, headerRect.Bottom, usableWidth, usableHeight - headerRect.Height - bodyFontHeight)

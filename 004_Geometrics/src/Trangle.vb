@@ -278,8 +278,10 @@ Public Class Trangle
         frameHeight = rightBottom - leftTop
         frameWidth = currentRight - leftMargin
 
-        InchX = _headerFont.GetHeight(e.Graphics)
-        lineLength = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        InchX = _headerFont.GetHeight()
+        lineLength = _bodyFont.GetHeight()
 
         ' The header is one header line high, the body takes the rest less one body line, and the
         ' footer is two body lines from the body's bottom. With frameHeight 900, header 28 and
@@ -339,7 +341,9 @@ Public Class Trangle
         Dim sf As New StringFormat
         sf.Alignment = StringAlignment.Center
         sf.LineAlignment = StringAlignment.Center
-        g.DrawString(t, f, b, rect, sf)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single

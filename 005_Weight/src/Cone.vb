@@ -222,8 +222,10 @@ Public Class Cone
         _pageHeight = _bottomMargin - _topMargin
         _pageWidth = _rightMargin - _leftMargin
 
-        _headerFontHeight = _headerFont.GetHeight(e.Graphics)
-        _bodyFontHeight = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        _headerFontHeight = _headerFont.GetHeight()
+        _bodyFontHeight = _bodyFont.GetHeight()
 
         _headerRect = New RectangleF(_leftMargin, _topMargin, _pageWidth, _headerFontHeight)
         _bodyRect = New RectangleF(_leftMargin, _headerRect.Bottom, _pageWidth, _pageHeight - _headerRect.Height - _bodyFontHeight)
@@ -279,7 +281,9 @@ Public Class Cone
         Dim sf As New StringFormat
         sf.Alignment = StringAlignment.Center
         sf.LineAlignment = StringAlignment.Center
-        g.DrawString(t, f, b, rect, sf)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single

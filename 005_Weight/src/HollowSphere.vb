@@ -241,9 +241,11 @@ Public Class HollowSphere
         printAreaWidth = rightMargin - leftMargin
         '************ HEADER REGION **************
         '**** Get Height from font *********
-        m_hgt = _headerFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        m_hgt = _headerFont.GetHeight()
         '***** Get the per size point ******
-        m_wid = _bodyFont.GetHeight(e.Graphics)
+        m_wid = _bodyFont.GetHeight()
         headerRegion = New RectangleF(leftMargin, topMargin, printAreaWidth, m_hgt)
 
         '************ MAIN REGION *************
@@ -306,7 +308,9 @@ Public Class HollowSphere
         Dim format As New StringFormat()
         format.Alignment = StringAlignment.Center
         format.LineAlignment = StringAlignment.Center
-        g.DrawString(t, f, b, rect, format)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), format)
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single

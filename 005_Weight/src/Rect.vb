@@ -255,9 +255,10 @@ Public Class Rect
         ' total printable area width
 
         ' Calculate the heights of text
-        headerHeight = _headerFont.GetHeight(e.Graphics)
-        ' Both heights come from this Graphics, so they are already in hundredths of an inch.
-        lineHeight = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        headerHeight = _headerFont.GetHeight()
+        lineHeight = _bodyFont.GetHeight()
 
         ' there are 3 'zones' to our document
         ' the "Header" rectangle, where the title goes
@@ -339,7 +340,11 @@ Public Class Rect
         sf.Alignment = StringAlignment.Center
         sf.LineAlignment = StringAlignment.Center
 
-        g.DrawString(t, f, b, rect, sf)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+
+        ' the page unit is inches.
+
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, _

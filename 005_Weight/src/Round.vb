@@ -197,8 +197,10 @@ Public Class Round
         _maxTextWidth = _rightMargin - _leftMargin
 
         '' Set the header height, body font size and the page areas.
-        _maxTextHeight = _headerFont.GetHeight(e.Graphics)
-        _bodyFontHieght = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        _maxTextHeight = _headerFont.GetHeight()
+        _bodyFontHieght = _bodyFont.GetHeight()
 
         _pageHeader = New RectangleF(_leftMargin, _topMargin, _maxTextWidth, _maxTextHeight)
         ' The body gets whatever height is left after the header and one body line. The footer
@@ -253,7 +255,9 @@ Public Class Round
         Dim _sf As StringFormat = New StringFormat()
         _sf.Alignment = StringAlignment.Center
         _sf.LineAlignment = StringAlignment.Center
-        g.DrawString(t, f, b, rect, _sf)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), _sf)
 
     End Sub
 

@@ -183,8 +183,10 @@ Public Class Sphere
         contentWidth = contentRight - contentLeft
 
         ' Calculate sizes.
-        fontHeight = _headerFont.GetHeight(e.Graphics)
-        lineHeight = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        fontHeight = _headerFont.GetHeight()
+        lineHeight = _bodyFont.GetHeight()
 
         ' Create rectangles for the three sections of the page that we want 
         ' to print.
@@ -249,7 +251,9 @@ Public Class Sphere
         _sf.LineAlignment = StringAlignment.Center
 
         ' Draw the text and the surrounding rectangle.
-        g.DrawString(t, f, b, rect, _sf)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), _sf)
     End Sub
 
 

@@ -251,8 +251,10 @@ Public Class Tube
         Dim rectFooter As RectangleF
 
         'determine the height in the graphics units for the header, body, and footer.
-        ht_Header = _headerFont.GetHeight(e.Graphics)
-        ht_Body = _bodyFont.GetHeight(e.Graphics)
+        ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
+        ' GetHeight(e.Graphics) leaves out the page scale.
+        ht_Header = _headerFont.GetHeight()
+        ht_Body = _bodyFont.GetHeight()
 
 
         'define the rectangle for the header => relative to the surface printable
@@ -323,7 +325,9 @@ Public Class Tube
         Dim sf As New StringFormat
         sf.Alignment = StringAlignment.Center
         sf.LineAlignment = StringAlignment.Center
-        g.DrawString(t, f, b, rect, sf)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
 
     End Sub
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
