@@ -32,5 +32,30 @@ Public Class PrintTests
         Finally
             RemoveHandler document.PrintPage, counter
         End Try
+
+        ' The page as the preview shows it: the title at the top, the report's lines apart from
+        ' each other, and the page number at the bottom.
+        Dim bands As List(Of Integer) = InkedBands(document)
+        Assert.InRange(bands.First(), 0, 200)
+        Assert.InRange(bands.Last(), 1000, 1169)
+        Assert.InRange(bands.Count, 6, 100)
     End Sub
+
+    ''' <summary>The top of each band of text on the previewed page, in hundredths of an inch.</summary>
+    Private Shared Function InkedBands(ByVal document As Drawing.Printing.PrintDocument) As List(Of Integer)
+        Dim preview As New Drawing.Printing.PreviewPrintController
+        document.PrintController = preview
+        document.Print()
+        Dim bands As New List(Of Integer)
+        Using page As New Drawing.Bitmap(preview.GetPreviewPageInfo()(0).Image)
+            Dim inkedAbove As Boolean = False
+            For y As Integer = 0 To page.Height - 1
+                Dim row As Integer = y
+                Dim inked As Boolean = Enumerable.Range(0, page.Width).Any(Function(x) page.GetPixel(x, row).GetBrightness() < 0.5)
+                If inked AndAlso Not inkedAbove Then bands.Add(y)
+                inkedAbove = inked
+            Next
+        End Using
+        Return bands
+    End Function
 End Class
