@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The Weight tabs' material list, with each material's coefficient of linear thermal expansion,
-''' and the key filter the three tabs share.
+''' and the calculation and key filter the three tabs share.
 ''' </summary>
 Module Materials
     Private ReadOnly Names() As String = {"Aluminum", "Brass", "Bronze", "Copper", "Glass", "Gold", "Iron", "Lead", _
@@ -17,12 +17,21 @@ Module Materials
     End Sub
 
     ''' <summary>
-    ''' What a dimension is multiplied by from the starting to the final temperature (degrees F):
-    ''' 1 + coefficient x (final - starting).
+    ''' Shows each dimension at the final temperature, d x (1 + coefficient x (final - starting)),
+    ''' in inches, beside its box; an empty box gets the message instead.
     ''' </summary>
-    Function ExpansionFactor(ByVal material As Integer, ByVal starting As Double, ByVal final As Double) As Double
-        Return 1 + Coefficients(material) / 1000000 * (final - starting)
-    End Function
+    Sub Expand(ByVal material As ComboBox, ByVal starting As TextBox, ByVal final As TextBox, ByVal dimensions() As TextBox, ByVal results() As Label)
+        ' In VB a string compared with Nothing is treated as "", so this catches empty boxes.
+        If dimensions.Concat({starting, final}).Any(Function(box) box.Text = Nothing) Then
+            MessageBox.Show("All fields MUST be filled with a numeric value")
+            Exit Sub
+        End If
+
+        Dim growth As Double = 1 + Coefficients(material.SelectedIndex) / 1000000 * (Val(final.Text) - Val(starting.Text))
+        For i As Integer = 0 To dimensions.Length - 1
+            results(i).Text = (Val(dimensions(i).Text) * growth).ToString("##,###.0000") & "  inches"
+        Next
+    End Sub
 
     ''' <summary>
     ''' Only the digits 0 to 9, Backspace, Enter and the period get through, and '-' where

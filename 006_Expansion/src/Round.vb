@@ -8,15 +8,7 @@ Public Class Round
     End Sub
 
     Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
-        ' In VB a string compared with Nothing is treated as "", so this catches empty boxes.
-        If Diameter.Text = Nothing Or Length.Text = Nothing Or StartTemp.Text = Nothing Or FinalTemp.Text = Nothing Then
-            MessageBox.Show("All fields MUST be filled with a numeric value")
-            Exit Sub
-        End If
-
-        Dim growth As Double = ExpansionFactor(Materials.SelectedIndex, Val(StartTemp.Text), Val(FinalTemp.Text))
-        lblDiameter.Text = (Val(Diameter.Text) * growth).ToString("##,###.0000") & "  inches"
-        lblLength.Text = (Val(Length.Text) * growth).ToString("##,###.0000") & "  inches"
+        Expand(Materials, StartTemp, FinalTemp, {Diameter, Length}, {lblDiameter, lblLength})
     End Sub
 
     Private Sub Dimension_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Diameter.KeyPress, Length.KeyPress
