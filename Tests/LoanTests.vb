@@ -36,6 +36,8 @@ Public Class LoanTests
     Public Sub APaymentGivesTheNumberOfPayments()
         Dim window As JalbeVo.frmLoan = Loan("10000", "6.5")
         window.opt_payments.Checked = True
+        Assert.Equal(Drawing.SystemColors.Window.ToArgb(), window.txtPayment.BackColor.ToArgb())
+        Assert.Equal(Drawing.SystemColors.Control.ToArgb(), window.txtmonths.BackColor.ToArgb())
         Fill(window.txtPayment, "500")
         window.cmdCalc.PerformClick()
 

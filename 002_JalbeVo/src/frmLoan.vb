@@ -84,7 +84,7 @@ Friend Class frmLoan
             ' Payment mode ignores the months box and disables it; the month count comes from the
             ' loop instead.
             MONTHS = 0
-            txtmonths.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            txtmonths.BackColor = System.Drawing.SystemColors.Control
             txtmonths.Enabled = False
 
             ' Stops once the balance is no more than half a payment. That leftover is not listed
@@ -179,9 +179,9 @@ L0:
         ' Setting Checked here raises opt_months_CheckedChanged, which clears the designer's
         ' default payment text at startup.
         opt_months.Checked = True 'made this active so that the user can select the other option to choose the other input box
-        txtmonths.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+        txtmonths.BackColor = System.Drawing.SystemColors.Window
         txtmonths.Enabled = True
-        txtPayment.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        txtPayment.BackColor = System.Drawing.SystemColors.Control
         txtPayment.Enabled = False
 
 	End Sub
@@ -264,9 +264,9 @@ L0:
         If eventSender.Checked Then
 
 
-            txtmonths.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtmonths.BackColor = System.Drawing.SystemColors.Window
             txtmonths.Enabled = True
-            txtPayment.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            txtPayment.BackColor = System.Drawing.SystemColors.Control
             txtPayment.Enabled = False
             txtPayment.Text = ""
 
@@ -277,10 +277,10 @@ L0:
         If eventSender.Checked Then
 
 
-            txtmonths.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            txtmonths.BackColor = System.Drawing.SystemColors.Control
             txtmonths.Enabled = False
             txtmonths.Text = ""
-            txtPayment.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtPayment.BackColor = System.Drawing.SystemColors.Window
             txtPayment.Enabled = True
 
 
