@@ -18,6 +18,7 @@ Public Class ConversionTests
     <InlineData("Area1", "txtSqfe", "1", "txtSqin", 144)>
     <InlineData("Speed1", "txt_Miles_hour", "1", "txt_Kilo_hour", 1.609344)>
     <InlineData("Time1", "txt_Hour", "1", "txt_Minute", 60)>
+    <InlineData("Time1", "txt_Milli", "2592000000", "txt_Month", 1)>
     <InlineData("Volume1", "txtGall", "1", "txtPint", 8)>
     Public Sub EnterFillsEveryBoxOfTheTab(ByVal calculator As String, ByVal source As String, ByVal value As String, ByVal target As String, ByVal expected As Double)
         Dim tab As Control = Ui.Tab(Conversions(), calculator)

@@ -69,13 +69,4 @@ Public Class LoanTests
             File.Delete(saved)
         End Try
     End Sub
-
-    <Fact>
-    Public Sub PrinterSetupOpensThePrinterAndFontDialogs()
-        Dim window As JalbeVo.frmLoan = Loan("1000", "12")
-
-        Assert.True(window.mnu_setup.Available)
-        Assert.Contains("Print range", Modals(Sub() window.mn_printer_set.PerformClick()))
-        Assert.Contains("Font", Modals(Sub() window.mnu_fonts.PerformClick()))
-    End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class PrintTests
     <InlineData("weight", "frm_Weight", "Cone1", "btnPrint", DialogResult.Yes)>
     Public Sub PrintDrawsTheReport(ByVal launcherButton As String, ByVal window As String, ByVal calculator As String, ByVal print As String, ByVal preview As DialogResult)
         Dim report As Control = Ui.Tab(Open(Find(Of Button)(Launcher(), launcherButton), window), calculator)
-        Dim document As Drawing.Printing.PrintDocument = CType(report.GetType().GetProperty("PrintDocument1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(report), Drawing.Printing.PrintDocument)
+        Dim document As Drawing.Printing.PrintDocument = ReportDocument(report)
         Dim drawn As Integer = 0
         Dim counter As Drawing.Printing.PrintPageEventHandler = Sub() drawn += 1
         AddHandler document.PrintPage, counter
@@ -40,6 +40,48 @@ Public Class PrintTests
         Assert.InRange(bands.Last(), 1000, 1169)
         Assert.InRange(bands.Count, 6, 100)
     End Sub
+
+    ''' <summary>
+    ''' Preview, print, then preview again on one report: each preview draws the page and sends no
+    ''' job to the printer, and the print between them sends one, whatever ran before.
+    ''' </summary>
+    <Fact>
+    Public Sub PreviewAndPrintInTurnEachDoTheirOwnWork()
+        Dim report As Control = Ui.Tab(Open(Find(Of Button)(Launcher(), "Gear"), "frmGear"), "Spur1")
+        Dim document As Drawing.Printing.PrintDocument = ReportDocument(report)
+        Dim drawn As Integer = 0
+        Dim counter As Drawing.Printing.PrintPageEventHandler = Sub() drawn += 1
+        AddHandler document.PrintPage, counter
+        Try
+            For Each preview As DialogResult In {DialogResult.Yes, DialogResult.No, DialogResult.Yes}
+                Dim jobs As Integer = PrinterJobs()
+                drawn = 0
+                ' Page setup OK, the preview question, then the print dialog OK after No; the
+                ' preview is closed.
+                Dim answers() As DialogResult = {DialogResult.OK, preview, DialogResult.OK}
+                Modals(Sub() Find(Of Button)(report, "cmd_Print").PerformClick(), answers.Take(If(preview = DialogResult.No, 3, 2)).ToArray())
+
+                Assert.NotEqual(0, drawn)
+                Assert.Equal(If(preview = DialogResult.No, jobs + 1, jobs), PrinterJobs())
+            Next
+        Finally
+            RemoveHandler document.PrintPage, counter
+        End Try
+    End Sub
+
+    Private Shared Function ReportDocument(ByVal report As Control) As Drawing.Printing.PrintDocument
+        Return CType(report.GetType().GetProperty("PrintDocument1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(report), Drawing.Printing.PrintDocument)
+    End Function
+
+    ''' <summary>How many jobs the printer has been sent, done or not.</summary>
+    Private Shared Function PrinterJobs() As Integer
+        Dim start As New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using lpstat As Process = Process.Start(start)
+            Dim listed As String = lpstat.StandardOutput.ReadToEnd()
+            lpstat.WaitForExit()
+            Return listed.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        End Using
+    End Function
 
     ''' <summary>The top of each band of text on the previewed page, in hundredths of an inch.</summary>
     Private Shared Function InkedBands(ByVal document As Drawing.Printing.PrintDocument) As List(Of Integer)

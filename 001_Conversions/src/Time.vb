@@ -89,7 +89,7 @@ Public Class Time
                 txt_Day.Text = Val(txt_Milli.Text * 1.157407407E-08)
                 txt_Hour.Text = Val(txt_Milli.Text * 2.777777778E-07)
                 ' 1 month = 30 days = 2592000 s = 2.592e9 ms.
-                txt_Month.Text = Val(txt_Milli.Text / 2.592e+6)
+                txt_Month.Text = Val(txt_Milli.Text / 2.592e+9)
                 txt_Minute.Text = Val(txt_Milli.Text / 60000)
                 txt_Nano.Text = Val(txt_Milli.Text * 1.0E+06)
                 txt_Second.Text = Val(txt_Milli.Text * 0.001)

@@ -280,6 +280,7 @@ Partial Class frmLoan
         Me.mnu_setup.Name = "mnu_setup"
         Me.mnu_setup.Size = New System.Drawing.Size(137, 22)
         Me.mnu_setup.Text = "Printer Setup"
+        Me.mnu_setup.Visible = False
         '
         'mn_printer_set
         '

@@ -152,6 +152,8 @@ Public Class Helical
             ' asked.
             pgResult = pageSetup.ShowDialog()
             If pgResult = DialogResult.Cancel Then Return
+            ' Mono's preview and print dialog leave their own controller on the document: start afresh.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             ' MessageBox.Show returns a DialogResult, but the Select compares it with MsgBoxResult
             ' values. This works because both enums use the same numbers (Yes = 6, No = 7).
             ' Closing the box any other way falls to Case Else.

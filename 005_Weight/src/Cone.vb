@@ -315,6 +315,8 @@ Public Class Cone
             If i = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
+            ' Mono's preview and print dialog leave their own controller on the document: start afresh.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 
             Dim result As Long
             result = MessageBox.Show("Do you what to Preview the document? ", "Information", MessageBoxButtons.YesNo)

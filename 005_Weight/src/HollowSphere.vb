@@ -340,6 +340,8 @@ Public Class HollowSphere
 
             ' Cancelling page setup ends here, before any preview or print.
             If result = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            ' Mono's preview and print dialog leave their own controller on the document: start afresh.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 
             Dim answer As Long
 

@@ -341,9 +341,7 @@ Public Class Rect
         sf.LineAlignment = StringAlignment.Center
 
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
-
         ' the page unit is inches.
-
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
     End Sub
 
@@ -385,6 +383,8 @@ Public Class Rect
 
             dlgResult = pgSetup.ShowDialog()
             If dlgResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            ' Mono's preview and print dialog leave their own controller on the document: start afresh.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 
             retval = MessageBox.Show("Do you what to Preview the document? ", "Information", MessageBoxButtons.YesNoCancel)
 

@@ -293,6 +293,8 @@ Public Class Round
             If ddialog = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
+            ' Mono's preview and print dialog leave their own controller on the document: start afresh.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 
             Dim l As Long
             ' DialogResult.Yes and No have the same numeric values as MsgBoxResult.Yes and No,

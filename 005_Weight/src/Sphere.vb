@@ -293,6 +293,8 @@ Public Class Sphere
             If psDialogResult = DialogResult.Cancel Then
                 Exit Sub
             End If
+            ' Mono's preview and print dialog leave their own controller on the document: start afresh.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 
 
             Dim printDesicion As Long

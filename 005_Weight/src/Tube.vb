@@ -354,6 +354,8 @@ Public Class Tube
             If (dialogResp = DialogResult.Cancel) Then
                 Exit Sub
             End If
+            ' Mono's preview and print dialog leave their own controller on the document: start afresh.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             Dim answer As Long
             answer = MessageBox.Show("Do you what to Preview the document? ", "Information", MessageBoxButtons.YesNo)
             Select Case answer
