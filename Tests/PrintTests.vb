@@ -22,9 +22,7 @@ Public Class PrintTests
         Dim counter As Drawing.Printing.PrintPageEventHandler = Sub() drawn += 1
         AddHandler document.PrintPage, counter
         Try
-            ' The print dialog, after No, is answered OK; the preview is closed.
-            Dim answers() As DialogResult = {DialogResult.OK, preview, DialogResult.OK}
-            Dim shown As String = Modals(Sub() Find(Of Button)(report, print).PerformClick(), answers.Take(If(preview = DialogResult.No, 3, 2)).ToArray())
+            Dim shown As String = ClickPrint(report, print, preview)
 
             Assert.Contains("Do you what to Preview the document?", shown)
             Assert.DoesNotContain("   at ", shown)
@@ -56,10 +54,7 @@ Public Class PrintTests
             For Each preview As DialogResult In {DialogResult.Yes, DialogResult.No, DialogResult.Yes}
                 Dim jobs As Integer = PrinterJobs()
                 drawn = 0
-                ' Page setup OK, the preview question, then the print dialog OK after No; the
-                ' preview is closed.
-                Dim answers() As DialogResult = {DialogResult.OK, preview, DialogResult.OK}
-                Modals(Sub() Find(Of Button)(report, "cmd_Print").PerformClick(), answers.Take(If(preview = DialogResult.No, 3, 2)).ToArray())
+                ClickPrint(report, "cmd_Print", preview)
 
                 Assert.NotEqual(0, drawn)
                 Assert.Equal(If(preview = DialogResult.No, jobs + 1, jobs), PrinterJobs())
@@ -68,6 +63,15 @@ Public Class PrintTests
             RemoveHandler document.PrintPage, counter
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Clicks the report's Print button: page setup OK, the preview question answered with preview,
+    ''' and after No the print dialog OK; the preview is closed. Returns what the windows showed.
+    ''' </summary>
+    Private Shared Function ClickPrint(ByVal report As Control, ByVal print As String, ByVal preview As DialogResult) As String
+        Dim answers() As DialogResult = {DialogResult.OK, preview, DialogResult.OK}
+        Return Modals(Sub() Find(Of Button)(report, print).PerformClick(), answers.Take(If(preview = DialogResult.No, 3, 2)).ToArray())
+    End Function
 
     Private Shared Function ReportDocument(ByVal report As Control) As Drawing.Printing.PrintDocument
         Return CType(report.GetType().GetProperty("PrintDocument1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(report), Drawing.Printing.PrintDocument)
