@@ -43,7 +43,11 @@ Public Class LauncherTests
         Using launcher As New JalbeVo.frmmain
             Modals(Sub() launcher.Show())
             launcher.WindowState = FormWindowState.Minimized
-            Application.DoEvents()
+            ' The window manager's answer can take more than one pass of the message loop.
+            Dim answered As Date = Now.AddSeconds(2)
+            Do While launcher.Visible AndAlso Now < answered
+                Application.DoEvents()
+            Loop
 
             Assert.False(launcher.Visible)
         End Using
