@@ -53,6 +53,23 @@ Public Class LauncherTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' An icon left to its finalizer takes itself out of the tray after the display has closed,
+    ''' which crashes or hangs the exit where there is a system tray.
+    ''' </summary>
+    <Fact>
+    Public Sub ClosingTheLauncherDisposesItsTrayIcon()
+        Dim launcher As New JalbeVo.frmmain
+        Modals(Sub() launcher.Show())
+        Dim icon As NotifyIcon = CType(GetType(JalbeVo.frmmain).GetProperty("NotifyIcon1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(launcher), NotifyIcon)
+        Dim disposed As Boolean = False
+        AddHandler icon.Disposed, Sub() disposed = True
+
+        launcher.Close()
+
+        Assert.True(disposed)
+    End Sub
+
     <Fact>
     Public Sub TheTrayMenuRestoresTheHiddenLauncher()
         Dim launcher As JalbeVo.frmmain = Ui.Launcher()

@@ -11,6 +11,9 @@
 			If Not components Is Nothing Then
 				components.Dispose()
 			End If
+			' Mono's NotifyIcon does not join components; left to its finalizer, it leaves the
+			' tray after the display has closed and crashes or hangs the exit.
+			NotifyIcon1.Dispose()
 		End If
 		MyBase.Dispose(Disposing)
 	End Sub
