@@ -20,11 +20,43 @@ Public Class ConversionTests
     <InlineData("Time1", "txt_Hour", "1", "txt_Minute", 60)>
     <InlineData("Time1", "txt_Milli", "2592000000", "txt_Month", 1)>
     <InlineData("Volume1", "txtGall", "1", "txtPint", 8)>
+    <InlineData("Volume1", "txtGall", "1", "txtLite", 3.785411784)>
     Public Sub EnterFillsEveryBoxOfTheTab(ByVal calculator As String, ByVal source As String, ByVal value As String, ByVal target As String, ByVal expected As Double)
         Dim tab As Control = Ui.Tab(Conversions(), calculator)
         Fill(Find(Of TextBox)(tab, source), value & vbCr)
 
         Assert.Equal(expected, CDbl(Find(Of TextBox)(tab, target).Text), 4)
+    End Sub
+
+    ''' <summary>Where the culture writes a comma for the decimal point, results keep their fraction.</summary>
+    <Theory>
+    <InlineData("Speed1", "txt_Miles_hour", "1", "txt_Kilo_hour", 1.609344)>
+    <InlineData("Area1", "txtSqin", "1", "txtSqfe", 0.0069444)>
+    <InlineData("Volume1", "txtLite", "1", "txtGall", 0.2641720524)>
+    Public Sub UnderACommaCultureResultsKeepTheirFraction(ByVal calculator As String, ByVal source As String, ByVal value As String, ByVal target As String, ByVal expected As Double)
+        InCommaCulture(Sub() EnterFillsEveryBoxOfTheTab(calculator, source, value, target, expected))
+    End Sub
+
+    <Fact>
+    Public Sub UnderACommaCultureEnterReadsAShownTemperatureBack()
+        InCommaCulture(
+            Sub()
+                Dim tab As Control = Ui.Tab(Conversions(), "Temperture1")
+                Fill(Find(Of TextBox)(tab, "txtCels"), "1" & vbCr)
+                Type(Find(Of TextBox)(tab, "txtReaumur"), vbCr)
+
+                Assert.Equal(1, CDbl(Find(Of TextBox)(tab, "txtCels").Text), 4)
+            End Sub)
+    End Sub
+
+    Private Shared Sub InCommaCulture(ByVal action As Action)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>

@@ -25,13 +25,13 @@ Partial Public Class Area
 				txtAcre.Text = Math.Abs(CDbl(txtAcre.Text))
 				' Text is coerced to Double for the multiply. For example, 2 acres gives 2 *
 				' 40485830 = 80971660 sq. cm.
-				txtSqce.Text = Val(CStr(txtAcre.Text * 40485830.0#))
-				txtSqme.Text = Val(CStr(txtAcre.Text * 4048.583))
-				txtSqki.Text = Val(CStr(txtAcre.Text * 0.004048583))
-				txtSqin.Text = Val(CStr(txtAcre.Text * 6275899.595))
-				txtSqfe.Text = Val(CStr(txtAcre.Text * 43533.15))
-				txtSqmi.Text = Val(CStr(txtAcre.Text * 0.001563158))
-				txtDunu.Text = Val(CStr(txtAcre.Text * 4.0483))
+				txtSqce.Text = Val(Str(txtAcre.Text * 40485830.0#))
+				txtSqme.Text = Val(Str(txtAcre.Text * 4048.583))
+				txtSqki.Text = Val(Str(txtAcre.Text * 0.004048583))
+				txtSqin.Text = Val(Str(txtAcre.Text * 6275899.595))
+				txtSqfe.Text = Val(Str(txtAcre.Text * 43533.15))
+				txtSqmi.Text = Val(Str(txtAcre.Text * 0.001563158))
+				txtDunu.Text = Val(Str(txtAcre.Text * 4.0483))
 			End If 
 		Catch excep As Exception
 			' Execution continues after the message. Boxes set before the failing line keep their
@@ -58,13 +58,13 @@ Partial Public Class Area
 				' These factors take 1 dunum as 1000 sq. m, so 3 dunums gives 3000 sq. m and 0.003
 				' sq. km.
 				txtDunu.Text = Math.Abs(CDbl(txtDunu.Text))
-				txtSqce.Text = Val(CStr(txtDunu.Text * 10000000#))
-				txtSqme.Text = Val(CStr(txtDunu.Text * 1000#))
-				txtSqki.Text = Val(CStr(txtDunu.Text * 0.001))
-				txtSqin.Text = Val(CStr(txtDunu.Text * 1550147.0#))
-				txtSqfe.Text = Val(CStr(txtDunu.Text * 10752.688))
-				txtSqmi.Text = Val(CStr(txtDunu.Text * 0.0003861))
-				txtAcre.Text = Val(CStr(txtDunu.Text * 0.2471))
+				txtSqce.Text = Val(Str(txtDunu.Text * 10000000#))
+				txtSqme.Text = Val(Str(txtDunu.Text * 1000#))
+				txtSqki.Text = Val(Str(txtDunu.Text * 0.001))
+				txtSqin.Text = Val(Str(txtDunu.Text * 1550147.0#))
+				txtSqfe.Text = Val(Str(txtDunu.Text * 10752.688))
+				txtSqmi.Text = Val(Str(txtDunu.Text * 0.0003861))
+				txtAcre.Text = Val(Str(txtDunu.Text * 0.2471))
 			End If 
 		Catch excep As Exception
 			MessageBox.Show(excep.Message & vbCrLf & excep.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
@@ -87,13 +87,13 @@ Partial Public Class Area
 			End If 
 			If KeyAscii = 13 Then
 				txtSqce.Text = Math.Abs(CDbl(txtSqce.Text))
-				txtSqme.Text = Val(CStr(txtSqce.Text * 0.0001))
-				txtSqki.Text = Val(CStr(txtSqce.Text * 0.0000000001))
-				txtSqin.Text = Val(CStr(txtSqce.Text * 0.15500031))
-				txtSqfe.Text = Val(CStr(txtSqce.Text * 0.001076391042))
-				txtSqmi.Text = Val(CStr(txtSqce.Text * 0.00000000003861006141))
-				txtDunu.Text = Val(CStr(txtSqce.Text * 0.0000001))
-				txtAcre.Text = Val(CStr(txtSqce.Text * 0.0000000247104393))
+				txtSqme.Text = Val(Str(txtSqce.Text * 0.0001))
+				txtSqki.Text = Val(Str(txtSqce.Text * 0.0000000001))
+				txtSqin.Text = Val(Str(txtSqce.Text * 0.15500031))
+				txtSqfe.Text = Val(Str(txtSqce.Text * 0.001076391042))
+				txtSqmi.Text = Val(Str(txtSqce.Text * 0.00000000003861006141))
+				txtDunu.Text = Val(Str(txtSqce.Text * 0.0000001))
+				txtAcre.Text = Val(Str(txtSqce.Text * 0.0000000247104393))
 			End If 
 		Catch excep As Exception
 			MessageBox.Show(excep.Message & vbCrLf & excep.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
@@ -114,13 +114,13 @@ Partial Public Class Area
 			End If 
 			If KeyAscii = 13 Then
 				txtSqfe.Text = Math.Abs(CDbl(txtSqfe.Text))
-				txtSqce.Text = Val(CStr(txtSqfe.Text * 929.0304))
-				txtSqme.Text = Val(CStr(txtSqfe.Text * 0.09290304))
-				txtSqki.Text = Val(CStr(txtSqfe.Text * 0.00000009290304))
-				txtSqin.Text = Val(CStr(txtSqfe.Text * 144))
-				txtSqmi.Text = Val(CStr(txtSqfe.Text * 0.00000003587006428))
-				txtDunu.Text = Val(CStr(txtSqfe.Text * 0.000092416))
-				txtAcre.Text = Val(CStr(txtSqfe.Text * 0.00002295674931))
+				txtSqce.Text = Val(Str(txtSqfe.Text * 929.0304))
+				txtSqme.Text = Val(Str(txtSqfe.Text * 0.09290304))
+				txtSqki.Text = Val(Str(txtSqfe.Text * 0.00000009290304))
+				txtSqin.Text = Val(Str(txtSqfe.Text * 144))
+				txtSqmi.Text = Val(Str(txtSqfe.Text * 0.00000003587006428))
+				txtDunu.Text = Val(Str(txtSqfe.Text * 0.000092416))
+				txtAcre.Text = Val(Str(txtSqfe.Text * 0.00002295674931))
 			End If 
 		Catch excep As Exception
 			MessageBox.Show(excep.Message & vbCrLf & excep.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
@@ -141,15 +141,15 @@ Partial Public Class Area
 			End If 
 			If KeyAscii = 13 Then
 				txtSqin.Text = Math.Abs(CDbl(txtSqin.Text))
-				txtSqce.Text = Val(CStr(txtSqin.Text * 6.4516))
-				txtSqme.Text = Val(CStr(txtSqin.Text * 0.000645163))
-				txtSqki.Text = Val(CStr(txtSqin.Text * 0.000000000645163))
-				txtSqfe.Text = Val(CStr(txtSqin.Text * 0.00694))
+				txtSqce.Text = Val(Str(txtSqin.Text * 6.4516))
+				txtSqme.Text = Val(Str(txtSqin.Text * 0.000645163))
+				txtSqki.Text = Val(Str(txtSqin.Text * 0.000000000645163))
+				txtSqfe.Text = Val(Str(txtSqin.Text * 0.00694))
 				' This is evaluated left to right as a quotient: 15501472 sq. inches give 0.003861
 				' sq. miles.
-				txtSqmi.Text = Val(CStr(txtSqin.Text * 0.003861 / 15501472.0#))
-				txtDunu.Text = Val(CStr(txtSqin.Text * 0.000000645))
-				txtAcre.Text = Val(CStr(txtSqin.Text * 0.00000015942))
+				txtSqmi.Text = Val(Str(txtSqin.Text * 0.003861 / 15501472.0#))
+				txtDunu.Text = Val(Str(txtSqin.Text * 0.000000645))
+				txtAcre.Text = Val(Str(txtSqin.Text * 0.00000015942))
 			End If 
 		Catch excep As Exception
 			MessageBox.Show(excep.Message & vbCrLf & excep.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
@@ -170,13 +170,13 @@ Partial Public Class Area
 			End If 
 			If KeyAscii = 13 Then
 				txtSqki.Text = Math.Abs(CDbl(txtSqki.Text))
-				txtSqce.Text = Val(CStr(txtSqki.Text * 10000000000.0#))
-				txtSqme.Text = Val(CStr(txtSqki.Text * 1000000.0#))
-				txtSqin.Text = Val(CStr(txtSqki.Text * 1550147200.0#))
-				txtSqfe.Text = Val(CStr(txtSqki.Text * 10752688))
-				txtSqmi.Text = Val(CStr(txtSqki.Text * 0.3861))
-				txtDunu.Text = Val(CStr(txtSqki.Text * 1000))
-				txtAcre.Text = Val(CStr(txtSqki.Text * 247.1))
+				txtSqce.Text = Val(Str(txtSqki.Text * 10000000000.0#))
+				txtSqme.Text = Val(Str(txtSqki.Text * 1000000.0#))
+				txtSqin.Text = Val(Str(txtSqki.Text * 1550147200.0#))
+				txtSqfe.Text = Val(Str(txtSqki.Text * 10752688))
+				txtSqmi.Text = Val(Str(txtSqki.Text * 0.3861))
+				txtDunu.Text = Val(Str(txtSqki.Text * 1000))
+				txtAcre.Text = Val(Str(txtSqki.Text * 247.1))
 			End If 
 		Catch excep As Exception
 			MessageBox.Show(excep.Message & vbCrLf & excep.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
@@ -197,13 +197,13 @@ Partial Public Class Area
 			End If 
 			If KeyAscii = 13 Then
 				txtSqme.Text = Math.Abs(CDbl(txtSqme.Text))
-				txtSqce.Text = Val(CStr(txtSqme.Text * 10000))
-				txtSqki.Text = Val(CStr(txtSqme.Text * 0.000001))
-				txtSqin.Text = Val(CStr(txtSqme.Text * 1550.1472))
-				txtSqfe.Text = Val(CStr(txtSqme.Text * 10.752688))
-				txtSqmi.Text = Val(CStr(txtSqme.Text * 0.0000003861))
-				txtDunu.Text = Val(CStr(txtSqme.Text * 0.001))
-				txtAcre.Text = Val(CStr(txtSqme.Text * 0.0002471))
+				txtSqce.Text = Val(Str(txtSqme.Text * 10000))
+				txtSqki.Text = Val(Str(txtSqme.Text * 0.000001))
+				txtSqin.Text = Val(Str(txtSqme.Text * 1550.1472))
+				txtSqfe.Text = Val(Str(txtSqme.Text * 10.752688))
+				txtSqmi.Text = Val(Str(txtSqme.Text * 0.0000003861))
+				txtDunu.Text = Val(Str(txtSqme.Text * 0.001))
+				txtAcre.Text = Val(Str(txtSqme.Text * 0.0002471))
 			End If 
 		Catch excep As Exception
 			MessageBox.Show(excep.Message & vbCrLf & excep.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
@@ -227,13 +227,13 @@ Partial Public Class Area
 				' Square miles go through 2.5899 sq. km first and then use the
 				' per-square-kilometre factor. For example, 1 sq. mile gives 2.5899 * 10000000000
 				' sq. cm, consistent with 2589900 sq. m on the next line.
-				txtSqce.Text = Val(CStr(txtSqmi.Text * 2.5899 * 10000000000.0#))
-				txtSqme.Text = Val(CStr(txtSqmi.Text * 2589900.0#))
-				txtSqki.Text = Val(CStr(txtSqmi.Text * 2.5899))
-				txtSqin.Text = Val(CStr(txtSqmi.Text * 2.5899 * 1550147200.0#))
-				txtSqfe.Text = Val(CStr(txtSqmi.Text * 2.5899 * 10752688))
-				txtDunu.Text = Val(CStr(txtSqmi.Text * 2589.9))
-				txtAcre.Text = Val(CStr(txtSqmi.Text * 640))
+				txtSqce.Text = Val(Str(txtSqmi.Text * 2.5899 * 10000000000.0#))
+				txtSqme.Text = Val(Str(txtSqmi.Text * 2589900.0#))
+				txtSqki.Text = Val(Str(txtSqmi.Text * 2.5899))
+				txtSqin.Text = Val(Str(txtSqmi.Text * 2.5899 * 1550147200.0#))
+				txtSqfe.Text = Val(Str(txtSqmi.Text * 2.5899 * 10752688))
+				txtDunu.Text = Val(Str(txtSqmi.Text * 2589.9))
+				txtAcre.Text = Val(Str(txtSqmi.Text * 640))
 			End If 
 		Catch excep As Exception
 			MessageBox.Show(excep.Message & vbCrLf & excep.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)

@@ -26,13 +26,13 @@ Public Class Speed
 				' in the handler.
 				txt_foot_second.Text = Math.Abs(CDbl(txt_foot_second.Text))
 				' Example: 88 ft/s * 0.6818181818 = 60 mph.
-				txt_Miles_hour.Text = Val(CStr(CDbl(txt_foot_second.Text) * 0.6818181818)) 'mph 0.6818181818 1/1.4666666666666667
-				txt_Kilo_hour.Text = Val(CStr(CDbl(txt_foot_second.Text) * 1.09728)) 'kmh 1.09728
-				txt_meters_second.Text = Val(CStr(CDbl(txt_foot_second.Text) * 0.3048)) 'm/s 0.3048
-				txt_Knot.Text = Val(CStr(CDbl(txt_foot_second.Text) * 0.5924838013)) 'kn 0.5924838013
+				txt_Miles_hour.Text = Val(Str(CDbl(txt_foot_second.Text) * 0.6818181818)) 'mph 0.6818181818 1/1.4666666666666667
+				txt_Kilo_hour.Text = Val(Str(CDbl(txt_foot_second.Text) * 1.09728)) 'kmh 1.09728
+				txt_meters_second.Text = Val(Str(CDbl(txt_foot_second.Text) * 0.3048)) 'm/s 0.3048
+				txt_Knot.Text = Val(Str(CDbl(txt_foot_second.Text) * 0.5924838013)) 'kn 0.5924838013
 				' Light holds the speed as a fraction of c: 299792458 m/s / 0.3048 = 983571056.4
 				' ft/s, so that many ft/s gives 1.
-				txt_light.Text = Val(CStr(CDbl(txt_foot_second.Text) / 983571056.4))
+				txt_light.Text = Val(Str(CDbl(txt_foot_second.Text) / 983571056.4))
 
 			End If
 
@@ -64,12 +64,12 @@ Public Class Speed
 			If KeyAscii = 13 Then
 
 				txt_Kilo_hour.Text = Math.Abs(CDbl(txt_Kilo_hour.Text))
-				txt_Miles_hour.Text = Val(CStr(CDbl(txt_Kilo_hour.Text) * 0.6213711922)) 'mph 0.6213711922
-				txt_foot_second.Text = Val(CStr(CDbl(txt_Kilo_hour.Text) * 0.9113444153)) 'f/s .9113444153
-				txt_meters_second.Text = Val(CStr(CDbl(txt_Kilo_hour.Text) * 0.2777777778)) 'm/s 0.2777777778
-				txt_Knot.Text = Val(CStr(CDbl(txt_Kilo_hour.Text) * 0.5399568035)) 'kn 0.5399568035
+				txt_Miles_hour.Text = Val(Str(CDbl(txt_Kilo_hour.Text) * 0.6213711922)) 'mph 0.6213711922
+				txt_foot_second.Text = Val(Str(CDbl(txt_Kilo_hour.Text) * 0.9113444153)) 'f/s .9113444153
+				txt_meters_second.Text = Val(Str(CDbl(txt_Kilo_hour.Text) * 0.2777777778)) 'm/s 0.2777777778
+				txt_Knot.Text = Val(Str(CDbl(txt_Kilo_hour.Text) * 0.5399568035)) 'kn 0.5399568035
 				' 299792458 m/s * 3.6 = 1079252848.8 km/h, rounded to 1079252849.
-				txt_light.Text = Val(CStr(CDbl(txt_Kilo_hour.Text) / 1079252849))
+				txt_light.Text = Val(Str(CDbl(txt_Kilo_hour.Text) / 1079252849))
 
 			End If
 
@@ -97,12 +97,12 @@ Public Class Speed
 			If KeyAscii = 13 Then
 
 				txt_Knot.Text = Math.Abs(CDbl(txt_Knot.Text))
-				txt_Kilo_hour.Text = Val(CStr(CDbl(txt_Knot.Text) * 1.852)) 'kmh 1.852
-				txt_foot_second.Text = Val(CStr(CDbl(txt_Knot.Text) * 1.687809857)) 'f/s 1.687809857
-				txt_Miles_hour.Text = Val(CStr(CDbl(txt_Knot.Text) * 1.150779448)) 'mph 1.150779448
-				txt_meters_second.Text = Val(CStr(CDbl(txt_Knot.Text) * 0.5144444444)) 'm/s 0.5144444444
+				txt_Kilo_hour.Text = Val(Str(CDbl(txt_Knot.Text) * 1.852)) 'kmh 1.852
+				txt_foot_second.Text = Val(Str(CDbl(txt_Knot.Text) * 1.687809857)) 'f/s 1.687809857
+				txt_Miles_hour.Text = Val(Str(CDbl(txt_Knot.Text) * 1.150779448)) 'mph 1.150779448
+				txt_meters_second.Text = Val(Str(CDbl(txt_Knot.Text) * 0.5144444444)) 'm/s 0.5144444444
 				' 1079252849 km/h / 1.852 = 582749918.4 knots.
-				txt_light.Text = Val(CStr(CDbl(txt_Knot.Text) / 582749918.4))
+				txt_light.Text = Val(Str(CDbl(txt_Knot.Text) / 582749918.4))
 
 			End If
 
@@ -130,12 +130,12 @@ Public Class Speed
 			If KeyAscii = 13 Then
 
 				txt_light.Text = Math.Abs(CDbl(txt_light.Text))
-				txt_Kilo_hour.Text = Val(CStr(CDbl(txt_light.Text) * 1079252849)) 'kmh 1079252849
-				txt_foot_second.Text = Val(CStr(CDbl(txt_light.Text) * 983571056.4)) 'f/s 983571056.4
+				txt_Kilo_hour.Text = Val(Str(CDbl(txt_light.Text) * 1079252849)) 'kmh 1079252849
+				txt_foot_second.Text = Val(Str(CDbl(txt_light.Text) * 983571056.4)) 'f/s 983571056.4
 				' 299792458 m/s * 2.236936292 is about 670616629.4 mph.
-				txt_Miles_hour.Text = Val(CStr(CDbl(txt_light.Text) * 670616629.4)) 'mph 670616629.4
-				txt_Knot.Text = Val(CStr(CDbl(txt_light.Text) * 582749918.4)) 'kn
-				txt_meters_second.Text = Val(CStr(CDbl(txt_light.Text) * 299792458)) 'm/s 299792458
+				txt_Miles_hour.Text = Val(Str(CDbl(txt_light.Text) * 670616629.4)) 'mph 670616629.4
+				txt_Knot.Text = Val(Str(CDbl(txt_light.Text) * 582749918.4)) 'kn
+				txt_meters_second.Text = Val(Str(CDbl(txt_light.Text) * 299792458)) 'm/s 299792458
 
 			End If
 
@@ -164,15 +164,15 @@ Public Class Speed
 
 				txt_meters_second.Text = Math.Abs(CDbl(txt_meters_second.Text))
 				'1 m/s = 3.6 km/h
-				txt_Kilo_hour.Text = Val(CStr(CDbl(txt_meters_second.Text) * 3.6)) 'kh
+				txt_Kilo_hour.Text = Val(Str(CDbl(txt_meters_second.Text) * 3.6)) 'kh
 				'1 m/s = 3.280839895 f/s
-				txt_foot_second.Text = Val(CStr(CDbl(txt_meters_second.Text) * 3.280839895)) 'fs
+				txt_foot_second.Text = Val(Str(CDbl(txt_meters_second.Text) * 3.280839895)) 'fs
 				'1 m/s = 2.236936292 mph
-				txt_Miles_hour.Text = Val(CStr(CDbl(txt_meters_second.Text) * 2.236936292)) 'mph
+				txt_Miles_hour.Text = Val(Str(CDbl(txt_meters_second.Text) * 2.236936292)) 'mph
 				'1 m/s = 1.943844492 Kts
-				txt_Knot.Text = Val(CStr(CDbl(txt_meters_second.Text) * 1.943844492)) 'kn
+				txt_Knot.Text = Val(Str(CDbl(txt_meters_second.Text) * 1.943844492)) 'kn
 				'1 s = 1/(2.99792458*10^8 m/s)
-				txt_light.Text = Val(CStr(CDbl(txt_meters_second.Text) / 299792458)) 'ls
+				txt_light.Text = Val(Str(CDbl(txt_meters_second.Text) / 299792458)) 'ls
 
 			End If
 
@@ -202,12 +202,12 @@ Public Class Speed
 				txt_Miles_hour.Text = Math.Abs(CDbl(txt_Miles_hour.Text))
 				' Divides by the factors the other handlers multiply by, so both directions of
 				' each unit pair use one factor.
-				txt_Kilo_hour.Text = Val(CStr(CDbl(txt_Miles_hour.Text) / 0.6213711922)) 'kh
-				txt_foot_second.Text = Val(CStr(CDbl(txt_Miles_hour.Text) / 0.6818181818)) ' fs
-				txt_meters_second.Text = Val(CStr(CDbl(txt_Miles_hour.Text) / 2.236936292)) ' m/s
+				txt_Kilo_hour.Text = Val(Str(CDbl(txt_Miles_hour.Text) / 0.6213711922)) 'kh
+				txt_foot_second.Text = Val(Str(CDbl(txt_Miles_hour.Text) / 0.6818181818)) ' fs
+				txt_meters_second.Text = Val(Str(CDbl(txt_Miles_hour.Text) / 2.236936292)) ' m/s
 				'1 MPH = 1/1.150779448 Kn
-				txt_Knot.Text = Val(CStr(CDbl(txt_Miles_hour.Text) / 1.150779448)) 'kn
-				txt_light.Text = Val(CStr(CDbl(txt_Miles_hour.Text) / 670616629.4)) 'light
+				txt_Knot.Text = Val(Str(CDbl(txt_Miles_hour.Text) / 1.150779448)) 'kn
+				txt_light.Text = Val(Str(CDbl(txt_Miles_hour.Text) / 670616629.4)) 'light
 
 			End If
 

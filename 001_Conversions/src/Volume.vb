@@ -31,12 +31,12 @@ Public Class Volume
                 ' rewritten first, so the lines below read the normalized value. Math.Abs drops a
                 ' minus sign that arrived by paste, since one cannot be typed.
                 txtPint.Text = Math.Abs(CDbl(txtPint.Text))
-                txtLite.Text = Val(CStr(CDbl(txtPint.Text) * 0.473176473))
-                txtGall.Text = Val(CStr(CDbl(txtPint.Text) * 0.125))
-                TxtCup.Text = Val(CStr(CDbl(txtPint.Text) * 2))
-                TxtTble.Text = Val(CStr(CDbl(txtPint.Text) * 32))
-                TxtTea.Text = Val(CStr(CDbl(txtPint.Text) * 96))
-                txt_cu_inch.Text = Val(CStr(CDbl(txtPint.Text) * 28.875))
+                txtLite.Text = Val(Str(CDbl(txtPint.Text) * 0.473176473))
+                txtGall.Text = Val(Str(CDbl(txtPint.Text) * 0.125))
+                TxtCup.Text = Val(Str(CDbl(txtPint.Text) * 2))
+                TxtTble.Text = Val(Str(CDbl(txtPint.Text) * 32))
+                TxtTea.Text = Val(Str(CDbl(txtPint.Text) * 96))
+                txt_cu_inch.Text = Val(Str(CDbl(txtPint.Text) * 28.875))
             End If
         Catch exc As System.Exception
             ' Conversion errors are caught and shown here rather than ending the program. Boxes
@@ -71,12 +71,12 @@ Public Class Volume
             '   above.  The '.' or '' allow doubles to work
             If KeyAscii = Keys.Return Then
                 TxtTble.Text = Math.Abs(CDbl(TxtTble.Text))
-                txtLite.Text = Val(CStr(CDbl(TxtTble.Text) * 0.01478676478))
-                txtGall.Text = Val(CStr(CDbl(TxtTble.Text) / 256))
-                TxtCup.Text = Val(CStr(CDbl(TxtTble.Text) / 16))
-                TxtTea.Text = Val(CStr(CDbl(TxtTble.Text) * 3))
-                txtPint.Text = Val(CStr(CDbl(TxtTble.Text) / 32))
-                txt_cu_inch.Text = Val(CStr(CDbl(TxtTble.Text) * 0.90234375))
+                txtLite.Text = Val(Str(CDbl(TxtTble.Text) * 0.01478676478))
+                txtGall.Text = Val(Str(CDbl(TxtTble.Text) / 256))
+                TxtCup.Text = Val(Str(CDbl(TxtTble.Text) / 16))
+                TxtTea.Text = Val(Str(CDbl(TxtTble.Text) * 3))
+                txtPint.Text = Val(Str(CDbl(TxtTble.Text) / 32))
+                txt_cu_inch.Text = Val(Str(CDbl(TxtTble.Text) * 0.90234375))
             End If
         Catch exc As System.Exception
             MessageBox.Show(exc.Message & ControlChars.NewLine & exc.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -107,12 +107,12 @@ Public Class Volume
             '   above.  The '.' or '' allow doubles to work
             If KeyAscii = Keys.Return Then
                 TxtTea.Text = Math.Abs(CDbl(TxtTea.Text))
-                txtLite.Text = Val(CStr(CDbl(TxtTea.Text) * 0.004928921594))
-                txtGall.Text = Val(CStr(CDbl(TxtTea.Text) * 0.001302083333))
-                TxtCup.Text = Val(CStr(CDbl(TxtTea.Text) * 0.02083333333))
-                TxtTble.Text = Val(CStr(CDbl(TxtTea.Text) * 0.3333333333))
-                txtPint.Text = Val(CStr(CDbl(TxtTea.Text) * 0.01041666667))
-                txt_cu_inch.Text = Val(CStr(CDbl(TxtTea.Text) * 0.30078125))
+                txtLite.Text = Val(Str(CDbl(TxtTea.Text) * 0.004928921594))
+                txtGall.Text = Val(Str(CDbl(TxtTea.Text) * 0.001302083333))
+                TxtCup.Text = Val(Str(CDbl(TxtTea.Text) * 0.02083333333))
+                TxtTble.Text = Val(Str(CDbl(TxtTea.Text) * 0.3333333333))
+                txtPint.Text = Val(Str(CDbl(TxtTea.Text) * 0.01041666667))
+                txt_cu_inch.Text = Val(Str(CDbl(TxtTea.Text) * 0.30078125))
 
             End If
         Catch exc As System.Exception
@@ -143,12 +143,12 @@ Public Class Volume
             '   above.  The '.' or '' allow doubles to work
             If KeyAscii = Keys.Return Then
                 txt_cu_inch.Text = Math.Abs(CDbl(txt_cu_inch.Text))
-                txtLite.Text = Val(CStr(CDbl(txt_cu_inch.Text) * 0.016387064))
-                txtGall.Text = Val(CStr(CDbl(txt_cu_inch.Text) * 0.004329004329))
-                TxtCup.Text = Val(CStr(CDbl(txt_cu_inch.Text) * 0.06926406926))
-                TxtTble.Text = Val(CStr(CDbl(txt_cu_inch.Text) * 1.108225108))
-                TxtTea.Text = Val(CStr(CDbl(txt_cu_inch.Text) * 3.324675325))
-                txtPint.Text = Val(CStr(CDbl(txt_cu_inch.Text) * 0.03463203463))
+                txtLite.Text = Val(Str(CDbl(txt_cu_inch.Text) * 0.016387064))
+                txtGall.Text = Val(Str(CDbl(txt_cu_inch.Text) * 0.004329004329))
+                TxtCup.Text = Val(Str(CDbl(txt_cu_inch.Text) * 0.06926406926))
+                TxtTble.Text = Val(Str(CDbl(txt_cu_inch.Text) * 1.108225108))
+                TxtTea.Text = Val(Str(CDbl(txt_cu_inch.Text) * 3.324675325))
+                txtPint.Text = Val(Str(CDbl(txt_cu_inch.Text) * 0.03463203463))
             End If
         Catch exc As System.Exception
             MessageBox.Show(exc.Message & ControlChars.NewLine & exc.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -179,12 +179,12 @@ Public Class Volume
             '   above.  The '.' or '' allow doubles to work
             If KeyAscii = Keys.Return Then
                 TxtCup.Text = Math.Abs(CDbl(TxtCup.Text))
-                txtGall.Text = Val(CStr(CDbl(TxtCup.Text) * 0.0625))
-                txtLite.Text = Val(CStr(CDbl(TxtCup.Text) * 0.2365882365))
-                txtPint.Text = Val(CStr(CDbl(TxtCup.Text) * 0.5))
-                TxtTble.Text = Val(CStr(CDbl(TxtCup.Text) * 16))
-                TxtTea.Text = Val(CStr(CDbl(TxtCup.Text) * 48))
-                txt_cu_inch.Text = Val(CStr(CDbl(TxtCup.Text) * 14.4375))
+                txtGall.Text = Val(Str(CDbl(TxtCup.Text) * 0.0625))
+                txtLite.Text = Val(Str(CDbl(TxtCup.Text) * 0.2365882365))
+                txtPint.Text = Val(Str(CDbl(TxtCup.Text) * 0.5))
+                TxtTble.Text = Val(Str(CDbl(TxtCup.Text) * 16))
+                TxtTea.Text = Val(Str(CDbl(TxtCup.Text) * 48))
+                txt_cu_inch.Text = Val(Str(CDbl(TxtCup.Text) * 14.4375))
             End If
         Catch exc As System.Exception
             MessageBox.Show(exc.Message & ControlChars.NewLine & exc.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -215,12 +215,12 @@ Public Class Volume
                 ' One gallon gives 8 pints, 16 cups, 256 tablespoons, 768 teaspoons and 231 cubic
                 ' inches.
                 txtGall.Text = Math.Abs(CDbl(txtGall.Text))
-                txtLite.Text = Val(CStr(CDbl(txtGall.Text) * 3.79))
-                txtPint.Text = Val(CStr(CDbl(txtGall.Text) * 8))
-                TxtCup.Text = Val(CStr(CDbl(txtGall.Text) * 16))
-                TxtTble.Text = Val(CStr(CDbl(txtGall.Text) * 256))
-                TxtTea.Text = Val(CStr(CDbl(txtGall.Text) * 768))
-                txt_cu_inch.Text = Val(CStr(CDbl(txtGall.Text) * 231))
+                txtLite.Text = Val(Str(CDbl(txtGall.Text) * 3.785411784))
+                txtPint.Text = Val(Str(CDbl(txtGall.Text) * 8))
+                TxtCup.Text = Val(Str(CDbl(txtGall.Text) * 16))
+                TxtTble.Text = Val(Str(CDbl(txtGall.Text) * 256))
+                TxtTea.Text = Val(Str(CDbl(txtGall.Text) * 768))
+                txt_cu_inch.Text = Val(Str(CDbl(txtGall.Text) * 231))
             End If
         Catch exc As System.Exception
             MessageBox.Show(exc.Message & ControlChars.NewLine & exc.StackTrace, "JalbeVo", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -252,12 +252,12 @@ Public Class Volume
             '   above.  The '.' or '' allow doubles to work
             If KeyAscii = Keys.Return Then
                 txtLite.Text = Math.Abs(CDbl(txtLite.Text))
-                txtPint.Text = Val(CStr(CDbl(txtLite.Text) * 2.113376419))
-                txtGall.Text = Val(CStr(CDbl(txtLite.Text) * 0.2641720524))
-                TxtCup.Text = Val(CStr(CDbl(txtLite.Text) * 4.226752838))
-                TxtTble.Text = Val(CStr(CDbl(txtLite.Text) * 67.6280454))
-                TxtTea.Text = Val(CStr(CDbl(txtLite.Text) * 202.8841362))
-                txt_cu_inch.Text = Val(CStr(CDbl(txtLite.Text) * 61.02374409))
+                txtPint.Text = Val(Str(CDbl(txtLite.Text) * 2.113376419))
+                txtGall.Text = Val(Str(CDbl(txtLite.Text) * 0.2641720524))
+                TxtCup.Text = Val(Str(CDbl(txtLite.Text) * 4.226752838))
+                TxtTble.Text = Val(Str(CDbl(txtLite.Text) * 67.6280454))
+                TxtTea.Text = Val(Str(CDbl(txtLite.Text) * 202.8841362))
+                txt_cu_inch.Text = Val(Str(CDbl(txtLite.Text) * 61.02374409))
 
             End If
         Catch exc As System.Exception

@@ -28,7 +28,7 @@ Partial Public Class Temperture
             If KeyAscii = 13 Then
                 ' CDbl throws on empty or malformed text. That lands in the Catch before any box
                 ' is written, so all five stay as they were.
-                Dim SetReaumur As Double = CDbl(CStr(Val(CStr(CDbl(txtReaumur.Text)))))
+                Dim SetReaumur As Double = CDbl(CStr(Val(Str(CDbl(txtReaumur.Text)))))
                 ' Every Convert call takes Celsius, Kelvin, Fahrenheit, Rankine and Reaumur in
                 ' that order, with the entered value in its own unit's slot.
                 ConvertReaumur(Celsius, Kelvin, Fahrenheit, Rankine, SetReaumur)
@@ -74,7 +74,7 @@ Partial Public Class Temperture
                     KeyAscii = 0
             End Select
             If KeyAscii = 13 Then
-                Dim SetRankine As Double = CDbl(CStr(Val(CStr(CDbl(txtRankine.Text)))))
+                Dim SetRankine As Double = CDbl(CStr(Val(Str(CDbl(txtRankine.Text)))))
                 ConvertRankine(Celsius, Kelvin, Fahrenheit, SetRankine, Reaumur)
                 txtCels.Text = Celsius
                 txtFahr.Text = Fahrenheit
@@ -110,7 +110,7 @@ Partial Public Class Temperture
                     KeyAscii = 0
             End Select
             If KeyAscii = 13 Then
-                Dim SetCelsius As Double = CDbl(CStr(Val(CStr(CDbl(txtCels.Text)))))
+                Dim SetCelsius As Double = CDbl(CStr(Val(Str(CDbl(txtCels.Text)))))
                 ConvertCelsius(SetCelsius, Kelvin, Fahrenheit, Rankine, Reaumur)
                 txtCels.Text = SetCelsius
                 txtFahr.Text = Fahrenheit
@@ -146,7 +146,7 @@ Partial Public Class Temperture
                     KeyAscii = 0
             End Select
             If KeyAscii = 13 Then
-                Dim SetFahrenheit As Double = CDbl(CStr(Val(CStr(CDbl(txtFahr.Text)))))
+                Dim SetFahrenheit As Double = CDbl(CStr(Val(Str(CDbl(txtFahr.Text)))))
                 ConvertFahrenheit(Celsius, Kelvin, SetFahrenheit, Rankine, Reaumur)
                 txtCels.Text = Celsius
                 txtFahr.Text = SetFahrenheit
@@ -182,7 +182,7 @@ Partial Public Class Temperture
                     KeyAscii = 0
             End Select
             If KeyAscii = 13 Then
-                Dim SetKelvin As Double = CDbl(CStr(Val(CStr(CDbl(txtKelv.Text)))))
+                Dim SetKelvin As Double = CDbl(CStr(Val(Str(CDbl(txtKelv.Text)))))
                 ConvertKelvin(Celsius, SetKelvin, Fahrenheit, Rankine, Reaumur)
                 txtCels.Text = Celsius
                 txtFahr.Text = Fahrenheit
