@@ -45,11 +45,15 @@ Public Class GearTests
     End Sub
 
     <Theory>
-    <InlineData("Spur1")>
-    <InlineData("Helical1")>
-    Public Sub AnEmptyFieldAsksForNumbers(ByVal calculator As String)
+    <InlineData("Spur1", "teeth", "")>
+    <InlineData("Helical1", "teeth", "")>
+    <InlineData("Spur1", "PDiameter", "1..2")>
+    <InlineData("Helical1", "HAngle", ".")>
+    <InlineData("Helical1", "WDiameterText", "1..2")>
+    Public Sub AnEmptyFieldAsksForNumbers(ByVal calculator As String, ByVal box As String, ByVal text As String)
         Dim gear As Control = GearTests.Calculator(calculator)
-        Find(Of TextBox)(gear, "teeth").Clear()
+        Fill(Find(Of TextBox)(gear, "teeth"), "20")
+        Fill(Find(Of TextBox)(gear, box), text)
 
         Assert.Contains("ALL fields MUST have a numeric value!", Modals(Sub() Find(Of Button)(gear, "cmdCalculate").PerformClick()))
     End Sub

@@ -18,6 +18,19 @@ Public Class GeometricTests
     End Sub
 
     <Fact>
+    Public Sub ComputingAgainReadsTheShownSidesBack()
+        Dim triangle As Control = Shape("Trangle1")
+        Find(Of Button)(triangle, "Command2").PerformClick()
+        Fill(Find(Of TextBox)(triangle, "sideb"), "3000")
+        Fill(Find(Of TextBox)(triangle, "sidec"), "4000")
+        Find(Of Button)(triangle, "Command1").PerformClick()
+        Find(Of Button)(triangle, "Command1").PerformClick()
+
+        Assert.Equal("5000.0000", Find(Of TextBox)(triangle, "sidea").Text)
+        Assert.Equal("3000.0000", Find(Of TextBox)(triangle, "sideb").Text)
+    End Sub
+
+    <Fact>
     Public Sub TriangleFromTheHypotenuseAndAnAngle()
         Dim triangle As Control = Shape("Trangle1")
         Find(Of Button)(triangle, "Command2").PerformClick()

@@ -48,6 +48,18 @@ Public Class LoanTests
         Assert.Equal("21", window.txtmonths.Text)
     End Sub
 
+    ''' <summary>A payment below the first month's interest, given or worked out from 2000 months.</summary>
+    <Theory>
+    <InlineData("txtPayment", "50")>
+    <InlineData("txtmonths", "2000")>
+    Public Sub APaymentThatDoesNotCoverTheInterestIsOutOfRange(ByVal box As String, ByVal value As String)
+        Dim window As JalbeVo.frmLoan = Loan("10000", "6.5")
+        If box = "txtPayment" Then window.opt_payments.Checked = True
+        Fill(Find(Of TextBox)(window, box), value)
+
+        Assert.Contains("outside the usable range", Modals(Sub() window.cmdCalc.PerformClick()))
+    End Sub
+
     <Fact>
     Public Sub AnEmptyAmountAsksForIt()
         Dim window As JalbeVo.frmLoan = Loan("", "6.5")
@@ -68,5 +80,19 @@ Public Class LoanTests
         Finally
             File.Delete(saved)
         End Try
+        Assert.Contains("missing", Modals(Sub() window.SaveListBox(window.List1, Path.Combine(Path.GetTempPath(), "missing", "schedule.txt"))))
+    End Sub
+
+    ''' <summary>The schedule's print document draws every line of the list, over as many pages as it needs.</summary>
+    <Fact>
+    Public Sub PrintingTheScheduleDrawsEveryLine()
+        Dim window As JalbeVo.frmLoan = Loan("10000", "6.5")
+        Fill(window.txtmonths, "60")
+        window.cmdCalc.PerformClick()
+        Dim preview As New Drawing.Printing.PreviewPrintController
+        window.PrintDocument1.PrintController = preview
+        window.PrintDocument1.Print()
+
+        Assert.Equal(2, preview.GetPreviewPageInfo().Length)
     End Sub
 End Class

@@ -19,6 +19,10 @@ Public Class WeightTests
         Find(Of Button)(shape, button).PerformClick()
 
         Assert.Equal(expected, Find(Of Label)(shape, result).Text)
+        ' The report prints the dimensions from their boxes.
+        For Each dimension As String In dimensions.Split(" "c)
+            Assert.Equal(dimension.Split("="c)(1), Find(Of TextBox)(shape, dimension.Split("="c)(0)).Text)
+        Next
     End Sub
 
     <Fact>

@@ -99,6 +99,8 @@ Friend Class frmLoan
                 ' zero.
                 If PRINC < PAYMT Then PAYMT = PRINC
                 PT = PAYMT - INPAY
+                ' A payment that does not cover the interest never pays the loan off.
+                If PT <= 0 Then GoTo L0
                 PRINC = PRINC - PT
                 List1.Items.Add(VB6.Format(MON, "0") & vbTab & VB6.Format(PT, "standard") & vbTab & vbTab & VB6.Format(INPAY, "standard") & vbTab & vbTab & VB6.Format(PRINC, "standard"))
                 TP = TP + PT
@@ -140,6 +142,7 @@ Friend Class frmLoan
                 If PRINC < PAYMT Then PAYMT = PRINC ' (payment rounds at last month if balance is less than the monthly payments)
 
                 PT = PAYMT - INPAY ' specifies how much of the principal portion of the monthly payments where subtracted from the principal balance of the loan
+                If PT <= 0 Then GoTo L0 ' the payment does not cover the interest, so the loan is never paid off
                 PRINC = PRINC - PT ' continues using the loop, subtracts payments from principal balance
 
                 List1.Items.Add(VB6.Format(MON, "0") & vbTab & VB6.Format(PT, "standard") & vbTab & vbTab & VB6.Format(INPAY, "standard") & vbTab & vbTab & VB6.Format(PRINC, "standard")) ' adds the month's row to the list box, columns separated by tabs
@@ -223,6 +226,7 @@ L0:
             Dim PageSetupDialog1 As New PageSetupDialog()
             PageSetupDialog1.Document = PrintDocument1
             Dim result As DialogResult = PageSetupDialog1.ShowDialog()
+            PageSetupDialog1.Dispose()
 
             If (result = System.Windows.Forms.DialogResult.Cancel) Then
                 Exit Sub
@@ -237,6 +241,7 @@ L0:
             ppd.ShowInTaskbar = True
 
             ppd.ShowDialog()
+            ppd.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message & Environment.NewLine & ex.StackTrace)
@@ -251,7 +256,7 @@ L0:
         CommonDialog1Save.Title = "Save As"
         CommonDialog1Save.DefaultExt = "txt"
         CommonDialog1Save.Filter = "Text (*.txt)|*.txt"
-        CommonDialog1Save.ShowDialog()
+        If CommonDialog1Save.ShowDialog() = DialogResult.Cancel Then Exit Sub
         SaveListBox(List1, CommonDialog1Save.FileName)
 
 L0:
@@ -356,12 +361,12 @@ L0:
 
 	''' <summary>
 	''' Writes each list line to the chosen file through file number 1, replacing what the file
-	''' held. Under Resume Next, any failing step is skipped without a message.
+	''' held. A failing step shows its error and closes the file.
 	''' </summary>
 	Sub SaveListBox(ByRef TheList As System.Windows.Forms.ListBox, ByRef Directory As String)
 		Dim Count As Integer
 		
-		On Error Resume Next
+		On Error GoTo L0
 		
 		' File number 1 is also used by LoadListBox, so the two must not run at the same time.
 		FileOpen(1, Directory, OpenMode.Output)
@@ -371,6 +376,10 @@ L0:
             PrintLine(1, VB6.GetItemString(TheList, Count))
         Next Count
 		
+		FileClose(1)
+		Exit Sub
+L0:
+		MessageBox.Show(Err.Description, "Error", MessageBoxButtons.OK)
 		FileClose(1)
 	End Sub
 	
@@ -402,6 +411,8 @@ L0:
         ' them existing in between.
         _headerFont = New Font("Arial", 24.0F, FontStyle.Underline, GraphicsUnit.World)
         _bodyFont = New Font("Arial", 12.0F, GraphicsUnit.World)
+        ' PrintPage reads the schedule from here, line by line, across the pages.
+        Data = New IO.StreamReader(New IO.MemoryStream(System.Text.Encoding.UTF8.GetBytes(String.Join(vbCrLf, List1.Items.Cast(Of String)()))))
 
     End Sub
 
@@ -457,9 +468,9 @@ L0:
 
         ' Set the left, top, right and Bottom margin sizes based on the
         ' bounds given by the PrintPageEventArgs.
-        left = e.MarginBounds.Left - margins.Left
+        left = e.MarginBounds.Left
         pageRight = e.MarginBounds.Right
-        top = e.MarginBounds.Top - margins.Top
+        top = e.MarginBounds.Top
         pageBottom = e.MarginBounds.Bottom
 
         ' The actual height we'll use for both rectangles.  Essential
@@ -470,9 +481,10 @@ L0:
         ' between the left and right margins.
         width = pageRight - left
 
-        ' Get the height of the Header and Body fonts.
-        headerHeight = _headerFont.GetHeight(e.Graphics)
-        bodyHeight = _bodyFont.GetHeight(e.Graphics)
+        ' Get the height of the Header and Body fonts. The fonts are in World units, so GetHeight()
+        ' is their height in page units as well; Mono's GetHeight(e.Graphics) leaves out the page scale.
+        headerHeight = _headerFont.GetHeight()
+        bodyHeight = _bodyFont.GetHeight()
 
         ' Create our three print areas, the Header, the Body
         ' and the page number
@@ -507,7 +519,7 @@ L0:
                 ' it here so that we're sure that this position
                 ' takes into account the indentations if any.
                 currentY = getCurrentY(currentLine, body.Top, inch)
-                e.Graphics.DrawString(CStr(List1.Items(i)), _bodyFont, _defaultBrush, body.Left + 160, currentY)
+                e.Graphics.DrawString(Data.ReadLine(), _bodyFont, _defaultBrush, body.Left + 160, currentY)
                 ' Increment to the next line.
                 currentY = getCurrentY(currentLine, body.Top, inch)
                 currentLine += 1
@@ -521,6 +533,7 @@ L0:
 
         ' If you need to print more, set this to true.
         If Data.Peek() <> -1 Then
+            _currentPage += 1
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -532,7 +545,10 @@ L0:
         stringFormat.Alignment = StringAlignment.Center
         stringFormat.LineAlignment = StringAlignment.Center
 
-        g.DrawString(t, f, b, rect, stringFormat)
+        ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
+        ' the page unit is inches.
+        g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), stringFormat)
+        stringFormat.Dispose()
 
     End Sub
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single

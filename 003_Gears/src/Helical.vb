@@ -52,9 +52,10 @@ Public Class Helical
         Dim RootDia As Double
         Dim RealPD As Double
 
-        ' In VB, a string compared to Nothing also matches "", so empty boxes are caught here. The
-        ' wire diameter box is left out because it may be blank.
-        If teeth.Text = Nothing Or HAngle.Text = Nothing Or PDiameter.Text = Nothing Or txtbacklash.Text = Nothing Then
+        ' Empty boxes and text CDbl can't read, such as "1..2" (the key filters allow more than one
+        ' dot), are caught here. The wire diameter box is checked only when it is not blank.
+        If Not IsNumeric(teeth.Text) Or Not IsNumeric(HAngle.Text) Or Not IsNumeric(PDiameter.Text) Or Not IsNumeric(txtbacklash.Text) _
+            Or (WDiameterText.Text <> Nothing And Not IsNumeric(WDiameterText.Text)) Then
             MessageBox.Show("ALL fields MUST have a numeric value!")
             Exit Sub
         End If
@@ -108,8 +109,7 @@ Public Class Helical
                 PDA = 14.5
         End Select
 
-        ' The key filters allow more than one dot. Text such as "1..2" reaches CDbl, which throws
-        ' here, and this handler has no Try.
+        ' The check above lets only numbers reach CDbl.
         NDT = CDbl(teeth.Text)
         HelixA = CDbl(HAngle.Text)
         PitchDia = CDbl(PDiameter.Text)
@@ -151,6 +151,7 @@ Public Class Helical
             ' Cancelling page setup ends the whole print action before the preview question is
             ' asked.
             pgResult = pageSetup.ShowDialog()
+            pageSetup.Dispose()
             If pgResult = DialogResult.Cancel Then Return
             ' Mono's preview and print dialog leave their own controller on the document: start afresh.
             PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
@@ -171,6 +172,7 @@ Public Class Helical
                     PrintPre.WindowState = FormWindowState.Normal
                     PrintPre.ShowInTaskbar = True
                     PrintPre.ShowDialog()
+                    PrintPre.Dispose()
                 Case Else
                     ' do nothing...
             End Select
@@ -241,12 +243,12 @@ Public Class Helical
         e.Graphics.TranslateTransform(-mi.Left, -mi.Top)
 
         ' calculate the left margin (hard margin + soft margin until 1st byte of writable area).
-        leftMargin = e.MarginBounds.Left - mi.Left
+        leftMargin = e.MarginBounds.Left
         ' nWidth holds the right margin edge and nTotalWidth holds the bottom margin edge.
         ' rectHeadHeight is therefore used as the width of every rectangle, and rectMainHeight as
         ' the body height.
         nWidth = e.MarginBounds.Right
-        nBottomOfHeaderRect = e.MarginBounds.Top - mi.Top
+        nBottomOfHeaderRect = e.MarginBounds.Top
         nTotalWidth = e.MarginBounds.Bottom
         ' actual printable area rectangle (inside the soft margin)...
         rectMainHeight = nTotalWidth - nBottomOfHeaderRect
@@ -373,6 +375,7 @@ Public Class Helical
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), format)
+        format.Dispose()
     End Sub
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
         Return topMargin + (currentLine * fontHeight)

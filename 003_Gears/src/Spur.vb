@@ -51,8 +51,8 @@ Public Class Spur
         Dim dRootDia As Double
 
         ' The combos always have a selection from Load, so only the three text boxes are checked
-        ' for being empty.
-        If (teeth.Text = "" Or PDiameter.Text = "" Or txtbacklash.Text = "") Then
+        ' for being empty or not a number CDbl can read, such as "1..2".
+        If (Not IsNumeric(teeth.Text) Or Not IsNumeric(PDiameter.Text) Or Not IsNumeric(txtbacklash.Text)) Then
             MessageBox.Show("ALL fields MUST have a numeric value!")
             Exit Sub
         End If
@@ -142,6 +142,7 @@ Public Class Spur
             ' the print dialog use. Cancelling here stops both.
             pageSetupDlg.Document = PrintDocument1
             Dim dres As DialogResult = pageSetupDlg.ShowDialog()
+            pageSetupDlg.Dispose()
 
             If dres = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
@@ -158,6 +159,7 @@ Public Class Spur
                     printPreviewDlg.WindowState = FormWindowState.Normal
                     printPreviewDlg.ShowInTaskbar = True
                     printPreviewDlg.ShowDialog()
+                    printPreviewDlg.Dispose()
                 Case DialogResult.No
                     PrintDialog1.Document = PrintDocument1
                     If (PrintDialog1.ShowDialog() = DialogResult.OK) Then
@@ -183,6 +185,7 @@ Public Class Spur
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), stringFmt)
+        stringFmt.Dispose()
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
@@ -265,9 +268,9 @@ Public Class Spur
 
         e.Graphics.TranslateTransform(-marginInfo.Left, -marginInfo.Top)
 
-        leftMargin = e.MarginBounds.Left - marginInfo.Left
+        leftMargin = e.MarginBounds.Left
         rightMargin = e.MarginBounds.Right
-        topMargin = e.MarginBounds.Top - marginInfo.Top
+        topMargin = e.MarginBounds.Top
         bottomMargin = e.MarginBounds.Bottom
 
         usableHeight = bottomMargin - topMargin

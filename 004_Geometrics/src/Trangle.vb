@@ -17,8 +17,7 @@ Public Class Trangle
 
         Dim x, y, z, t1, t2, area As Double
         ' Val always reads the period as the decimal point and stops at the first character it
-        ' can't read, so empty text gives 0 and a reformatted "1,234.5000" reads back as 1. This
-        ' is why the fields are cleared before each new calculation.
+        ' can't read, so empty text gives 0; the results below are written in a form it reads back.
         x = Val(sidea.Text)
         y = Val(sideb.Text)
         z = Val(sidec.Text)
@@ -27,14 +26,14 @@ Public Class Trangle
 
         Call RightTriangle(x, y, z, t1, t2, area)
 
-        ' The results overwrite the inputs with four decimals, a group separator and the current
-        ' culture's decimal mark; a value below 1 shows with no leading digit, e.g. 0.5 becomes
+        ' The results overwrite the inputs with four decimals, no group separator and a period
+        ' for the decimal mark; a value below 1 shows with no leading digit, e.g. 0.5 becomes
         ' ".5000".
-        sidea.Text = CStr(x.ToString("##,###.0000"))
-        sideb.Text = CStr(y.ToString("##,###.0000"))
-        sidec.Text = CStr(z.ToString("##,###.0000"))
-        angleB.Text = CStr(t1.ToString("##,###.0000"))
-        angleC.Text = CStr(t2.ToString("##,###.0000"))
+        sidea.Text = CStr(x.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
+        sideb.Text = CStr(y.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
+        sidec.Text = CStr(z.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
+        angleB.Text = CStr(t1.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
+        angleC.Text = CStr(t2.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
         lblArea.Text = "The area of these triangle is " + CStr(area.ToString("##,###.000000"))
     End Sub
 
@@ -271,9 +270,9 @@ Public Class Trangle
         e.Graphics.PageScale = 0.01 'so x/100 = inches
         e.Graphics.TranslateTransform(-marginInfo.Left, -marginInfo.Top)
 
-        leftMargin = e.MarginBounds.Left - marginInfo.Left
+        leftMargin = e.MarginBounds.Left
         currentRight = e.MarginBounds.Right
-        leftTop = e.MarginBounds.Top - marginInfo.Top
+        leftTop = e.MarginBounds.Top
         rightBottom = e.MarginBounds.Bottom
         frameHeight = rightBottom - leftTop
         frameWidth = currentRight - leftMargin
@@ -344,6 +343,7 @@ Public Class Trangle
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
+        sf.Dispose()
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
@@ -369,6 +369,7 @@ Public Class Trangle
             ' carry into both preview and print. Cancel stops the whole print.
             objPS.Document = PrintDocument1
             objDR = objPS.ShowDialog()
+            objPS.Dispose()
             If objDR = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
@@ -387,6 +388,7 @@ Public Class Trangle
                     objPPV.WindowState = FormWindowState.Normal
                     objPPV.ShowInTaskbar = True
                     objPPV.ShowDialog()
+                    objPPV.Dispose()
 
                 Case Windows.Forms.DialogResult.No
 

@@ -210,13 +210,13 @@ Public Class Cone
         e.Graphics.PageUnit = GraphicsUnit.Inch
         e.Graphics.PageScale = 0.01F
 
-        ' The origin is shifted by m's Left and Top, so those values are subtracted from the left
-        ' and top margins below.
+        ' The origin is shifted by m's Left and Top to the paper's corner, where e.MarginBounds is
+        ' measured from, so the margins below are used as they are.
         e.Graphics.TranslateTransform(-m.Left, -m.Top)
 
-        _leftMargin = e.MarginBounds.Left - m.Left
+        _leftMargin = e.MarginBounds.Left
         _rightMargin = e.MarginBounds.Right
-        _topMargin = e.MarginBounds.Top - m.Top
+        _topMargin = e.MarginBounds.Top
         _bottomMargin = e.MarginBounds.Bottom
 
         _pageHeight = _bottomMargin - _topMargin
@@ -284,6 +284,7 @@ Public Class Cone
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
+        sf.Dispose()
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
@@ -312,6 +313,7 @@ Public Class Cone
             printpage.Document = PrintDocument1
             ' Cancelling page setup ends the print request with nothing shown or printed.
             i = printpage.ShowDialog
+            printpage.Dispose()
             If i = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
@@ -329,6 +331,7 @@ Public Class Cone
                     ppdForm.WindowState = FormWindowState.Normal
                     ppdForm.ShowInTaskbar = True
                     ppdForm.ShowDialog()
+                    ppdForm.Dispose()
                 Case MsgBoxResult.No
                     PrintDialog1.Document = PrintDocument1
                     If PrintDialog1.ShowDialog = DialogResult.OK Then

@@ -233,9 +233,9 @@ Public Class HollowSphere
         e.Graphics.PageUnit = GraphicsUnit.Inch
         e.Graphics.PageScale = 0.01
         e.Graphics.TranslateTransform(-marginInf.Left, -marginInf.Top)
-        leftMargin = e.MarginBounds.Left - marginInf.Left
+        leftMargin = e.MarginBounds.Left
         rightMargin = e.MarginBounds.Right
-        topMargin = e.MarginBounds.Top - marginInf.Top
+        topMargin = e.MarginBounds.Top
         bottomMargin = e.MarginBounds.Bottom
         printAreaHeight = bottomMargin - topMargin
         printAreaWidth = rightMargin - leftMargin
@@ -311,6 +311,7 @@ Public Class HollowSphere
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), format)
+        format.Dispose()
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
@@ -337,6 +338,7 @@ Public Class HollowSphere
 
             PageSetupDialog.Document = Me.PrintDocument1
             Dim result As DialogResult = PageSetupDialog.ShowDialog()
+            PageSetupDialog.Dispose()
 
             ' Cancelling page setup ends here, before any preview or print.
             If result = Windows.Forms.DialogResult.Cancel Then Exit Sub
@@ -356,6 +358,7 @@ Public Class HollowSphere
                     previewDlg.WindowState = FormWindowState.Normal
                     previewDlg.ShowInTaskbar = True
                     previewDlg.ShowDialog()
+                    previewDlg.Dispose()
                 Case 7           ' User chose No.
                     PrintDialog1.Document = Me.PrintDocument1
                     If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -241,11 +241,11 @@ Public Class Rect
 
         bounds = e.MarginBounds
 
-        pageLeft = bounds.Left - m.Left
+        pageLeft = bounds.Left
         ' left edge of the printable area of the page, offset by the Left margin
         pageRight = bounds.Right
         ' right edge of the printable area of the page
-        pageTop = bounds.Top - m.Top
+        pageTop = bounds.Top
         ' same idea, for the top of the page
         pageBottom = bounds.Bottom
         ' same idea, for the bottom
@@ -343,6 +343,7 @@ Public Class Rect
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
+        sf.Dispose()
     End Sub
 
     Private Function getCurrentY(ByVal currentLine As Integer, _
@@ -382,6 +383,7 @@ Public Class Rect
             pgSetup.Document = PrintDocument1
 
             dlgResult = pgSetup.ShowDialog()
+            pgSetup.Dispose()
             If dlgResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
             ' Mono's preview and print dialog leave their own controller on the document: start afresh.
             PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
@@ -399,6 +401,7 @@ Public Class Rect
                     Dialog.WindowState = FormWindowState.Normal
                     Dialog.ShowInTaskbar = True
                     Dialog.ShowDialog()
+                    Dialog.Dispose()
 
                 Case DialogResult.No
                     ' go ahead and print the page

@@ -188,9 +188,9 @@ Public Class Round
 
         ' MarginBounds is measured in hundredths of an inch from the paper edge, which matches the
         ' page unit set above.
-        _leftMargin = e.MarginBounds.Left - _marginInfo.Left
+        _leftMargin = e.MarginBounds.Left
         _rightMargin = e.MarginBounds.Right
-        _topMargin = e.MarginBounds.Top - _marginInfo.Top
+        _topMargin = e.MarginBounds.Top
         _bottomMargin = e.MarginBounds.Bottom
 
         _maxBodyHeight = _bottomMargin - _topMargin
@@ -258,6 +258,7 @@ Public Class Round
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), _sf)
+        _sf.Dispose()
 
     End Sub
 
@@ -289,6 +290,7 @@ Public Class Round
             PageSetupDialog1.Document = PrintDocument1
             Dim ddialog As DialogResult
             ddialog = PageSetupDialog1.ShowDialog
+            PageSetupDialog1.Dispose()
 
             If ddialog = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
@@ -312,6 +314,7 @@ Public Class Round
                     PrintPreviewDialog1.WindowState = FormWindowState.Normal
                     PrintPreviewDialog1.ShowInTaskbar = True
                     PrintPreviewDialog1.ShowDialog()
+                    PrintPreviewDialog1.Dispose()
 
                 Case MsgBoxResult.No
 

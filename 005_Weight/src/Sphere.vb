@@ -84,7 +84,7 @@ Public Class Sphere
             ' the calculation and leaves the weight at 0.
             If OutsideD = Nothing Then
             Else
-                txtODsphere.Text = ""
+                Label15.Text = ""
                 Sphere_Weight = SphereWieght(OutsideD, Sp_Weightdensity)
             End If
         End If
@@ -175,9 +175,9 @@ Public Class Sphere
         e.Graphics.TranslateTransform(-pageMargins.Left, -pageMargins.Top)
 
         ' Calculate the margins plus the bottom of the content area.
-        contentLeft = e.MarginBounds.Left - pageMargins.Left
+        contentLeft = e.MarginBounds.Left
         contentRight = e.MarginBounds.Right
-        contentTop = e.MarginBounds.Top - pageMargins.Top
+        contentTop = e.MarginBounds.Top
         contentBottom = e.MarginBounds.Bottom
         contentHeight = contentBottom - contentTop
         contentWidth = contentRight - contentLeft
@@ -254,6 +254,7 @@ Public Class Sphere
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), _sf)
+        _sf.Dispose()
     End Sub
 
 
@@ -290,6 +291,7 @@ Public Class Sphere
             ' On OK the chosen page settings are stored on PrintDocument1, so both the preview and
             ' the printout use them.
             psDialogResult = psd.ShowDialog()
+            psd.Dispose()
             If psDialogResult = DialogResult.Cancel Then
                 Exit Sub
             End If
@@ -312,6 +314,7 @@ Public Class Sphere
                     preview.ShowInTaskbar = True
 
                     preview.ShowDialog()
+                    preview.Dispose()
                 Case MsgBoxResult.No
                     PrintDialog1.Document = PrintDocument1
                     If PrintDialog1.ShowDialog() = DialogResult.OK Then

@@ -237,9 +237,9 @@ Public Class Tube
         e.Graphics.TranslateTransform(-margins.Left, -margins.Top)
 
         'Work out the printable area
-        leftMargin = e.MarginBounds.Left - margins.Left
+        leftMargin = e.MarginBounds.Left
         rightMargin = e.MarginBounds.Right
-        topMargin = e.MarginBounds.Top - margins.Top
+        topMargin = e.MarginBounds.Top
         bottomMargin = e.MarginBounds.Bottom
         printableHeight = bottomMargin - topMargin
         printableWidth = rightMargin - leftMargin
@@ -328,6 +328,7 @@ Public Class Tube
         ' Centred on the rectangle's middle point: Mono draws nothing into a layout rectangle once
         ' the page unit is inches.
         g.DrawString(t, f, b, New PointF(rect.X + rect.Width / 2, rect.Y + rect.Height / 2), sf)
+        sf.Dispose()
 
     End Sub
     Private Function getCurrentY(ByVal currentLine As Integer, ByVal topMargin As Single, ByVal fontHeight As Single) As Single
@@ -351,6 +352,7 @@ Public Class Tube
             ' Cancelling page setup ends the whole print request.
             setupDialog.Document = PrintDocument1
             dialogResp = setupDialog.ShowDialog()
+            setupDialog.Dispose()
             If (dialogResp = DialogResult.Cancel) Then
                 Exit Sub
             End If
@@ -367,6 +369,7 @@ Public Class Tube
                     previewDialog.ShowInTaskbar = True
 
                     previewDialog.ShowDialog()
+                    previewDialog.Dispose()
                 Case 7
                     PrintDialog1.Document = PrintDocument1
 
