@@ -242,7 +242,7 @@ Public Class Rect
         bounds = e.MarginBounds
 
         pageLeft = bounds.Left
-        ' left edge of the printable area of the page, offset by the Left margin
+        ' left edge of the area inside the margins, measured from the paper's edge
         pageRight = bounds.Right
         ' right edge of the printable area of the page
         pageTop = bounds.Top
