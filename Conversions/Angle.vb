@@ -41,8 +41,7 @@ Partial Public Class Angle
         Dim TurnOutput As Double
         ' Only Enter runs a conversion. Digits and Backspace skip it and reach the box unchanged.
         Try
-            ' 13 is the same value as Keys.Return in the filter above.
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' Empty text, a lone "." or text with two points makes CDbl throw here, before any
                 ' box changes. Text can still reach the box without passing the key filter, for
                 ' example when pasted through the context menu. Math.Abs turns such a negative
@@ -113,7 +112,6 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            ' Keys.Return is 13, the value the other handlers compare against directly.
             If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' Empty or unreadable text throws into the Catch before any box is written. A
                 ' negative value that got in by pasting becomes positive.
@@ -172,7 +170,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' CDbl throws on empty text or a second '.', and the Catch then shows the error
                 ' without touching any box.
                 GradInput = Math.Abs(CDbl(txtAngleGrad.Text))
@@ -229,7 +227,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' A value made negative by pasted text is converted as its magnitude.
                 MilInput = Math.Abs(CDbl(txtAngleMil.Text))
                 ' MilInput must be the fourth argument. Because binding is positional, putting it
@@ -285,7 +283,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' An empty box or an unreadable number sends control to the Catch, and all boxes
                 ' keep their old text.
                 MinInput = Math.Abs(CDbl(txtAngleMinute.Text))
@@ -342,7 +340,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' Math.Abs means "-1" reaching this box by pasting is converted as 1.
                 OctantInput = Math.Abs(CDbl(txtAngleOctant.Text))
                 ' OctantInput is the sixth argument. The other slots are results and are still 0
@@ -398,7 +396,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' CDbl throws on empty text, and the Catch reports it without changing any box.
                 QuadInput = Math.Abs(CDbl(txtAngleQuadrant.Text))
                 ' QuadInput must stay in the seventh slot. Swapping it with a neighbour changes
@@ -454,7 +452,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' Radian values are typed as plain decimals, and '.' is the only non-digit the
                 ' filter accepts.
                 RadInput = Math.Abs(CDbl(txtAngleRadian.Text))
@@ -509,7 +507,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' Empty or malformed text throws here, before ConvertAngle runs or any box is
                 ' written.
                 RevInput = Math.Abs(CDbl(txtAngleRevolution.Text))
@@ -566,7 +564,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' A negative value pasted into the box is converted as its magnitude: "-2" becomes
                 ' 2.
                 RightInput = Math.Abs(CDbl(txtAngleRightAngle.Text))
@@ -622,7 +620,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' CDbl throws on text it cannot read, and the Catch then leaves all boxes
                 ' unchanged.
                 SecondInput = Math.Abs(CDbl(txtAngleSecond.Text))
@@ -679,7 +677,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' Math.Abs means a negative value that got in by pasting is converted as positive.
                 SextantInput = Math.Abs(CDbl(txtAngleSextant.Text))
                 ' SextantInput takes the twelfth slot. The other arguments are still 0 on entry
@@ -735,7 +733,7 @@ Partial Public Class Angle
         Dim SignInput As Double
         Dim TurnOutput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' Empty text or a second '.' throws into the Catch before any box changes.
                 SignInput = Math.Abs(CDbl(txtAngleSign.Text))
                 ' SignInput must be the thirteenth argument, which is the sign position in
@@ -791,7 +789,7 @@ Partial Public Class Angle
         Dim SignOutput As Double
         Dim TurnInput As Double
         Try
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 ' A negative value pasted into the box is converted as its magnitude.
                 TurnInput = Math.Abs(CDbl(txtAngleTurn.Text))
                 ' TurnInput is the fourteenth and last argument. The preceding thirteen come back

@@ -37,7 +37,7 @@ Module PBmodule
     ''' </summary>
     Public Declare Function SplitPath Lib "HelicalGear.dll" Alias "SPLITPATH" (<MarshalAs(UnmanagedType.AnsiBStr)> ByRef Path As String, ByRef Section As Short) As String
     Public Declare Function NormalizePath Lib "HelicalGear.dll" Alias "NORMALIZEPATH" (<MarshalAs(UnmanagedType.AnsiBStr)> ByRef Path As String) As String
-    Public Declare Function addquotes Lib "HelicalGear.dll" Alias "ADDQUOTES" (<MarshalAs(UnmanagedType.AnsiBStr)> ByRef str_Renamed As String) As String
+    Public Declare Function addquotes Lib "HelicalGear.dll" Alias "ADDQUOTES" (<MarshalAs(UnmanagedType.AnsiBStr)> ByRef str As String) As String
     Public Declare Function FileExist Lib "HelicalGear.dll" Alias "FILEEXIST" (<MarshalAs(UnmanagedType.AnsiBStr)> ByRef Path As String) As String
     ''' <summary>
     ''' This list is SpurGear's with HelixAngle added as the fourth argument. Moving a call between

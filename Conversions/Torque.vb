@@ -44,7 +44,7 @@ Public Class Torque
 
             ' Only Enter starts a conversion. Digits, the point and Backspace fall through and the
             ' text box inserts them as usual.
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
 
                 ' CDbl reads the text using the current culture's number format. An empty field or
                 ' a lone "." throws, and the catch shows the message box before any field has
@@ -114,7 +114,7 @@ Public Class Torque
                     Readkey = 0
             End Select
 
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
                 '  lb-in
                 lolbIn = Math.Abs(CDbl(txt_LBIN.Text))
                 ConvertTorque(lolbft, lolbIn, looznIn, lodyneCm, lonM, lonCM, lokgM, logramCm)
@@ -171,7 +171,7 @@ Public Class Torque
                     Readkey = 0
             End Select
 
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
                 '  D/CM
                 lodyneCm = Math.Abs(CDbl(txt_DyneCM.Text))
                 ConvertTorque(lolbft, lolbIn, looznIn, lodyneCm, lonM, lonCM, lokgM, logramCm)
@@ -229,7 +229,7 @@ Public Class Torque
                     Readkey = 0
             End Select
 
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
                 '  Newton-m
                 lonM = Math.Abs(CDbl(txt_NM.Text))
                 ConvertTorque(lolbft, lolbIn, looznIn, lodyneCm, lonM, lonCM, lokgM, logramCm)
@@ -286,7 +286,7 @@ Public Class Torque
                     Readkey = 0
             End Select
 
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
                 '  Oz-in
                 looznIn = Math.Abs(CDbl(txt_ozin.Text))
                 ConvertTorque(lolbft, lolbIn, looznIn, lodyneCm, lonM, lonCM, lokgM, logramCm)
@@ -344,7 +344,7 @@ Public Class Torque
                     Readkey = 0
             End Select
 
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
 
                 '  Newton-Cm
                 lonCM = Math.Abs(CDbl(txt_NCM.Text))
@@ -402,7 +402,7 @@ Public Class Torque
                     Readkey = 0
             End Select
 
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
 
                 '  Kg-m
                 lokgM = Math.Abs(CDbl(txt_KGM.Text))
@@ -460,7 +460,7 @@ Public Class Torque
                     Readkey = 0
             End Select
 
-            If Readkey = 13 Then
+            If Readkey = Keys.Enter Then
                 '  gm-cm
                 logramCm = Math.Abs(CDbl(txt_GRCM.Text))
                 ConvertTorque(lolbft, lolbIn, looznIn, lodyneCm, lonM, lonCM, lokgM, logramCm)
