@@ -40,17 +40,17 @@ Public Class Helical
 
     Private Sub cmdCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalculate.Click
         Dim backlash As Double
-        Dim HelixA As Double
-        Dim pitchA As Double
-        Dim PDA As Double
-        Dim NDT As Double
+        Dim HelixAngle As Double
+        Dim DiametralPitch As Double
+        Dim PressureAngleDeg As Double
+        Dim NumTeeth As Double
         Dim PitchDia As Double
         Dim WDiameter As Double
-        Dim ODIa As Double
+        Dim OutsideDia As Double
         Dim OverWireDia As Double
-        Dim NTT As Double
+        Dim RealNumTeeth As Double
         Dim RootDia As Double
-        Dim RealPD As Double
+        Dim RealPitchDia As Double
 
         ' Empty boxes and text CDbl can't read, such as "1..2" (the key filters allow more than one
         ' dot), are caught here. The wire diameter box is checked only when it is not blank.
@@ -61,36 +61,36 @@ Public Class Helical
         End If
 
         ' Index 0 to 13 must match the order of the Pitch items in Helical_Load. If the combo has
-        ' no selection (-1), pitchA stays 0 and the guard below skips the calculation.
+        ' no selection (-1), DiametralPitch stays 0 and the guard below skips the calculation.
         Select Case Pitch.SelectedIndex
             Case 0
-                pitchA = 32
+                DiametralPitch = 32
             Case 1
-                pitchA = 20
+                DiametralPitch = 20
             Case 2
-                pitchA = 18
+                DiametralPitch = 18
             Case 3
-                pitchA = 16
+                DiametralPitch = 16
             Case 4
-                pitchA = 14
+                DiametralPitch = 14
             Case 5
-                pitchA = 12
+                DiametralPitch = 12
             Case 6
-                pitchA = 10
+                DiametralPitch = 10
             Case 7
-                pitchA = 9
+                DiametralPitch = 9
             Case 8
-                pitchA = 8
+                DiametralPitch = 8
             Case 9
-                pitchA = 7
+                DiametralPitch = 7
             Case 10
-                pitchA = 6
+                DiametralPitch = 6
             Case 11
-                pitchA = 5
+                DiametralPitch = 5
             Case 12
-                pitchA = 4
+                DiametralPitch = 4
             Case 13
-                pitchA = 3
+                DiametralPitch = 3
         End Select
 
         ' "17 1/2" and "14 1/2" cannot go through CDbl, so the angle comes from the list index
@@ -98,20 +98,20 @@ Public Class Helical
         ' Helical_Load.
         Select Case PressureAngle.SelectedIndex
             Case 0
-                PDA = 30
+                PressureAngleDeg = 30
             Case 1
-                PDA = 25
+                PressureAngleDeg = 25
             Case 2
-                PDA = 20
+                PressureAngleDeg = 20
             Case 3
-                PDA = 17.5
+                PressureAngleDeg = 17.5
             Case 4
-                PDA = 14.5
+                PressureAngleDeg = 14.5
         End Select
 
         ' The check above lets only numbers reach CDbl.
-        NDT = CDbl(teeth.Text)
-        HelixA = CDbl(HAngle.Text)
+        NumTeeth = CDbl(teeth.Text)
+        HelixAngle = CDbl(HAngle.Text)
         PitchDia = CDbl(PDiameter.Text)
         backlash = CDbl(txtbacklash.Text)
         ' When the box is blank, WDiameter starts at 0. The box is then rewritten below with
@@ -120,19 +120,19 @@ Public Class Helical
 
         ' If any of these is zero, HelicalGear is not called and every result keeps its default of
         ' 0. With this format, 0 shows as ".0000". Backlash alone is allowed to be zero.
-        If NDT <> 0 AndAlso pitchA <> 0 AndAlso PDA <> 0 AndAlso HelixA <> 0 AndAlso PitchDia <> 0 Then
-            PBmodule.HelicalGear(NDT, pitchA, PDA, HelixA, PitchDia, backlash, ODIa, WDiameter, OverWireDia, RealPD, NTT, RootDia)
+        If NumTeeth <> 0 AndAlso DiametralPitch <> 0 AndAlso PressureAngleDeg <> 0 AndAlso HelixAngle <> 0 AndAlso PitchDia <> 0 Then
+            PBmodule.HelicalGear(NumTeeth, DiametralPitch, PressureAngleDeg, HelixAngle, PitchDia, backlash, OutsideDia, WDiameter, OverWireDia, RealPitchDia, RealNumTeeth, RootDia)
         End If
 
         ' "#,###.0000" drops a leading zero and groups thousands. For example, 1234.5 shows as
         ' "1,234.5000" and 0.25 shows as ".2500".
-        ODiameter.Text = ODIa.ToString("#,###.0000")
+        ODiameter.Text = OutsideDia.ToString("#,###.0000")
         WDiameterText.Text = WDiameter.ToString("#,###.0000")
         OMeasurement.Text = OverWireDia.ToString("#,###.0000")
-        Rpitch.Text = RealPD.ToString("#,###.0000")
+        Rpitch.Text = RealPitchDia.ToString("#,###.0000")
         ' The tooth count is shown with CStr, not with the four-decimal format used for the other
         ' results.
-        numberofteeth.Text = CStr(NTT)
+        numberofteeth.Text = CStr(RealNumTeeth)
 
         Me.rootdia.Text = RootDia.ToString("#,###.0000")
         ' Backlash is written back in the result format, so 0.002 becomes ".0020". The printed
@@ -206,20 +206,20 @@ Public Class Helical
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim headerString As String = "LS Gear Calculator - Helical Gears"
         Dim leftMargin As Single = 0
-        Dim nBottomOfHeaderRect As Single = 0
-        Dim nTotalWidth As Single
-        Dim rectMainHeight As Single
-        Dim rectHeadHeight As Single
-        Dim nWidth As Single = 0
+        Dim nTopMargin As Single = 0
+        Dim nBottomMargin As Single
+        Dim nUsableHeight As Single
+        Dim nUsableWidth As Single
+        Dim nRightMargin As Single = 0
         Dim nHeaderHeight As Single
         Dim nBodyLineHeight As Single
         Dim nLines As Integer
         Dim nSingleLineHeight As Single
         Dim nCurrentLine As Integer
 
-        nTotalWidth = 0
-        rectMainHeight = 0
-        rectHeadHeight = 0
+        nBottomMargin = 0
+        nUsableHeight = 0
+        nUsableWidth = 0
         ' stores the device context pointer...
         Dim hDC As IntPtr
 
@@ -244,15 +244,12 @@ Public Class Helical
 
         ' calculate the left margin (hard margin + soft margin until 1st byte of writable area).
         leftMargin = e.MarginBounds.Left
-        ' nWidth holds the right margin edge and nTotalWidth holds the bottom margin edge.
-        ' rectHeadHeight is therefore used as the width of every rectangle, and rectMainHeight as
-        ' the body height.
-        nWidth = e.MarginBounds.Right
-        nBottomOfHeaderRect = e.MarginBounds.Top
-        nTotalWidth = e.MarginBounds.Bottom
+        nRightMargin = e.MarginBounds.Right
+        nTopMargin = e.MarginBounds.Top
+        nBottomMargin = e.MarginBounds.Bottom
         ' actual printable area rectangle (inside the soft margin)...
-        rectMainHeight = nTotalWidth - nBottomOfHeaderRect
-        rectHeadHeight = nWidth - leftMargin
+        nUsableHeight = nBottomMargin - nTopMargin
+        nUsableWidth = nRightMargin - leftMargin
         ' the header area...
         ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
         ' GetHeight(e.Graphics) leaves out the page scale.
@@ -260,13 +257,12 @@ Public Class Helical
         nSingleLineHeight = _bodyFont.GetHeight()
 
         ' rectangle for the header
-        Dim rectHeader As New System.Drawing.RectangleF(leftMargin, nBottomOfHeaderRect, rectHeadHeight, nHeaderHeight)
+        Dim rectHeader As New System.Drawing.RectangleF(leftMargin, nTopMargin, nUsableWidth, nHeaderHeight)
         ' rectangle for the body
-        Dim rectBody As New System.Drawing.RectangleF(leftMargin, rectHeader.Bottom, rectHeadHeight, rectMainHeight - rectHeader.Height - nSingleLineHeight)
+        Dim rectBody As New System.Drawing.RectangleF(leftMargin, rectHeader.Bottom, nUsableWidth, nUsableHeight - rectHeader.Height - nSingleLineHeight)
         ' rectangle for the footer
-        Dim rectMain As New System.Drawing.RectangleF(leftMargin, rectBody.Bottom, rectHeadHeight, nSingleLineHeight * 2)
+        Dim rectFooter As New System.Drawing.RectangleF(leftMargin, rectBody.Bottom, nUsableWidth, nSingleLineHeight * 2)
 
-        Dim documentText As String = ""
         centerText(e.Graphics, headerString, _headerFont, _defaultBrush, rectHeader)
 
         ' the line height comes from the GetHeight function...
@@ -275,94 +271,94 @@ Public Class Helical
         ' start with 2 for the soft margin...
         nCurrentLine = 2
 
-        Dim nYRateControl As Single = 0
+        Dim nCurrentY As Single = 0
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         ' Each y value is taken before the step, so the step sets the gap before the next line. A
         ' step of 2 leaves one blank line and a step of 4 leaves three.
         nCurrentLine += 4
 
-        e.Graphics.DrawString("Today's date is : " + DateTime.Today.ToString("MMM d yyyy"), _bodyFont, _defaultBrush, rectBody.Left, nYRateControl)
+        e.Graphics.DrawString("Today's date is : " + DateTime.Today.ToString("MMM d yyyy"), _bodyFont, _defaultBrush, rectBody.Left, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 2
 
         ' The report prints the current text of the controls, not freshly computed values.
         ' Printing before Calculate therefore shows blank results.
-        e.Graphics.DrawString("The number of teeth entered into the form was  " + teeth.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
+        e.Graphics.DrawString("The number of teeth entered into the form was  " + teeth.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
-
-        nCurrentLine += 2
-
-        e.Graphics.DrawString("The diametral pitch entered into the form was  " + Pitch.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
-
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 2
 
-        e.Graphics.DrawString("The normal pressure angle entered into the form was  " + PressureAngle.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
+        e.Graphics.DrawString("The diametral pitch entered into the form was  " + Pitch.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
-
-        nCurrentLine += 2
-
-        e.Graphics.DrawString("The helix angle entered into the form was  " + HAngle.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
-
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 2
 
-        e.Graphics.DrawString("The pitch diameter entered into the form was  " + PDiameter.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
+        e.Graphics.DrawString("The normal pressure angle entered into the form was  " + PressureAngle.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+
+        nCurrentLine += 2
+
+        e.Graphics.DrawString("The helix angle entered into the form was  " + HAngle.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
+
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+
+        nCurrentLine += 2
+
+        e.Graphics.DrawString("The pitch diameter entered into the form was  " + PDiameter.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
+
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 4
 
-        e.Graphics.DrawString("The backlash entered into the form was  " + txtbacklash.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
+        e.Graphics.DrawString("The backlash entered into the form was  " + txtbacklash.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
-
-        nCurrentLine += 2
-
-        e.Graphics.DrawString("Outside diameter is  " + ODiameter.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nYRateControl)
-
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 2
 
-        e.Graphics.DrawString("The wire diameter is  " + WDiameterText.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nYRateControl)
+        e.Graphics.DrawString("Outside diameter is  " + ODiameter.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 2
 
-        e.Graphics.DrawString("The over wire diameter is  " + OMeasurement.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nYRateControl)
+        e.Graphics.DrawString("The wire diameter is  " + WDiameterText.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+
+        nCurrentLine += 2
+
+        e.Graphics.DrawString("The over wire diameter is  " + OMeasurement.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nCurrentY)
+
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 4
 
-        e.Graphics.DrawString("The root diameter is  " + rootdia.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nYRateControl)
+        e.Graphics.DrawString("The root diameter is  " + rootdia.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 50, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
-
-        nCurrentLine += 2
-
-        e.Graphics.DrawString("The real pitch diameter using the information enter into the form  " + Rpitch.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
-
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
 
         nCurrentLine += 2
 
-        e.Graphics.DrawString("The real number of teeth using the information enter into the form  " + numberofteeth.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nYRateControl)
+        e.Graphics.DrawString("The real pitch diameter using the information enter into the form  " + Rpitch.Text + " inches", _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
 
-        nYRateControl = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
+
+        nCurrentLine += 2
+
+        e.Graphics.DrawString("The real number of teeth using the information enter into the form  " + numberofteeth.Text, _bodyFont, _defaultBrush, rectBody.Left + 25, nCurrentY)
+
+        nCurrentY = getCurrentY(nCurrentLine, rectBody.Top, nBodyLineHeight)
         ' Only one page is ever drawn, because HasMorePages is never set. The footer always reads
         ' "Page 1".
-        centerText(e.Graphics, "Page " + (_currentPage).ToString, _bodyFont, _defaultBrush, rectMain)
+        centerText(e.Graphics, "Page " + (_currentPage).ToString, _bodyFont, _defaultBrush, rectFooter)
     End Sub
     ''' <summary>
     ''' Text is centred both across and down the rectangle. It is used for the header and for the

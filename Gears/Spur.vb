@@ -44,10 +44,10 @@ Public Class Spur
 
     Private Sub cmdCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalculate.Click
         '/////// the parameter names star with a lower case letter that represents the TYPE of variable (i-integer; d-double; s-string l-long
-        Dim iNumber_of_Teeth As Double
+        Dim dNumber_of_Teeth As Double
         Dim dPitch, dPressureAngle, dPitch_Diameter, dBacklash As Double
         Dim dOutsideDia, dMeasurementOverWires, dWiresDiameter, dRealPitchDia As Double
-        Dim iRealNumberOfTeeth As Double
+        Dim dRealNumberOfTeeth As Double
         Dim dRootDia As Double
 
         ' The combos always have a selection from Load, so only the three text boxes are checked
@@ -103,7 +103,7 @@ Public Class Spur
                 dPitch = 3.0#
         End Select
 
-        iNumber_of_Teeth = CDbl(teeth.Text)
+        dNumber_of_Teeth = CDbl(teeth.Text)
         dPitch_Diameter = CDbl(PDiameter.Text)
         dBacklash = CDbl(txtbacklash.Text)
 
@@ -111,12 +111,12 @@ Public Class Spur
         ' Comparing a Double with Nothing compares it with 0, so a zero tooth count, pitch or
         ' pitch diameter skips SpurGear. All results then stay 0 and are still written to the
         ' labels below.
-        If iNumber_of_Teeth = Nothing Then
+        If dNumber_of_Teeth = Nothing Then
         ElseIf dPitch = Nothing Then
         ElseIf dPitch_Diameter = Nothing Then
         Else
-            SpurGear(iNumber_of_Teeth, dPitch, dPressureAngle, dPitch_Diameter, _
-                dBacklash, dOutsideDia, dWiresDiameter, dMeasurementOverWires, dRealPitchDia, iRealNumberOfTeeth, dRootDia)
+            SpurGear(dNumber_of_Teeth, dPitch, dPressureAngle, dPitch_Diameter, _
+                dBacklash, dOutsideDia, dWiresDiameter, dMeasurementOverWires, dRealPitchDia, dRealNumberOfTeeth, dRootDia)
         End If
 
         ' "#,###.0000" drops the leading zero and groups thousands, so 0.75 shows ".7500" and
@@ -127,7 +127,7 @@ Public Class Spur
         Rpitch.Text = dRealPitchDia.ToString("#,###.0000") & " Real Pitch Diameter using the above information"
         ' "#,###" rounds to a whole number and prints nothing at all for 0. For example, 23.6
         ' shows "24".
-        numberofteeth.Text = iRealNumberOfTeeth.ToString("#,###") & " Real number of teeth using the above information"
+        numberofteeth.Text = dRealNumberOfTeeth.ToString("#,###") & " Real number of teeth using the above information"
         rootdia.Text = dRootDia.ToString("#,###.0000") & " Root Diameter"
 
     End Sub
@@ -247,8 +247,6 @@ Public Class Spur
         Dim currentLine As Integer
         Dim currentY As Single
 
-        Dim page As String
-
         ' did not find returned PageSetupDialog margins, and 
         ' G.PageSetupDialog distroys PrintDocument.DefaultPageSettings Margins.
 
@@ -286,8 +284,6 @@ Public Class Spur
         footerRect = New RectangleF(leftMargin, bodyRect.Bottom, usableWidth, bodyFontHeight * 2)
 
         ' draw the Header Rectangle
-        page = ""
-
         centerText(e.Graphics, headerTitle, _headerFont, _defaultBrush, headerRect) ' centers the header
 
         lineHeight = bodyFontHeight
