@@ -3,14 +3,14 @@
 ''' </summary>
 Public Class Circle
 
-    Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         diameter.Text = ""
         radius.Text = ""
         circumference.Text = ""
         area.Text = ""
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+    Private Sub btnCompute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompute.Click
         Dim d, r, c, a As Double
         ' Circles reads the first box that holds a value, so the fields are cleared before each new
         ' calculation.
@@ -21,10 +21,10 @@ Public Class Circle
 
         Call Circles(d, r, c, a)
 
-        diameter.Text = CStr(d.ToString("##,###.0000"))
-        radius.Text = CStr(r.ToString("##,###.0000"))
-        circumference.Text = CStr(c.ToString("##,###.0000"))
-        area.Text = CStr(a.ToString("##,###.0000"))
+        diameter.Text = d.ToString("##,###.0000")
+        radius.Text = r.ToString("##,###.0000")
+        circumference.Text = c.ToString("##,###.0000")
+        area.Text = a.ToString("##,###.0000")
     End Sub
 
     Private Sub Box_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles diameter.KeyPress, radius.KeyPress, circumference.KeyPress, area.KeyPress

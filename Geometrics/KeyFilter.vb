@@ -9,9 +9,9 @@ Module KeyFilter
     Sub NumericKeys(ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim keyascii As Short = Asc(e.KeyChar)
 
-        If (keyascii = CType(Keys.Back, Short)) OrElse _
-           (keyascii = CType(Keys.Enter, Short)) OrElse _
-           (keyascii >= CType(Keys.D0, Short) AndAlso keyascii <= CType(Keys.D9, Short)) OrElse _
+        If (keyascii = Keys.Back) OrElse _
+           (keyascii = Keys.Enter) OrElse _
+           (keyascii >= Keys.D0 AndAlso keyascii <= Keys.D9) OrElse _
            (keyascii = 46) Then 'a digit, the decimal point or an editing key.
         Else
             keyascii = 0

@@ -15,8 +15,8 @@ Partial Class Ovals
         Me.lblArea = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
         Me.lblCircumference = New System.Windows.Forms.Label
-        Me.Command1 = New System.Windows.Forms.Button
-        Me.Command2 = New System.Windows.Forms.Button
+        Me.btnCompute = New System.Windows.Forms.Button
+        Me.btnClear = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'Label1
@@ -91,25 +91,25 @@ Partial Class Ovals
         Me.lblCircumference.Size = New System.Drawing.Size(97, 20)
         Me.lblCircumference.TabIndex = 7
         '
-        'Command1
+        'btnCompute
         '
-        Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command1.Location = New System.Drawing.Point(24, 160)
-        Me.Command1.Name = "Command1"
-        Me.Command1.Size = New System.Drawing.Size(153, 33)
-        Me.Command1.TabIndex = 8
-        Me.Command1.Text = "Compute"
-        Me.Command1.UseVisualStyleBackColor = True
+        Me.btnCompute.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCompute.Location = New System.Drawing.Point(24, 160)
+        Me.btnCompute.Name = "btnCompute"
+        Me.btnCompute.Size = New System.Drawing.Size(153, 33)
+        Me.btnCompute.TabIndex = 8
+        Me.btnCompute.Text = "Compute"
+        Me.btnCompute.UseVisualStyleBackColor = True
         '
-        'Command2
+        'btnClear
         '
-        Me.Command2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command2.Location = New System.Drawing.Point(200, 164)
-        Me.Command2.Name = "Command2"
-        Me.Command2.Size = New System.Drawing.Size(73, 25)
-        Me.Command2.TabIndex = 9
-        Me.Command2.Text = "Clear &Fields"
-        Me.Command2.UseVisualStyleBackColor = True
+        Me.btnClear.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClear.Location = New System.Drawing.Point(200, 164)
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.Size = New System.Drawing.Size(73, 25)
+        Me.btnClear.TabIndex = 9
+        Me.btnClear.Text = "Clear &Fields"
+        Me.btnClear.UseVisualStyleBackColor = True
         '
         'Ovals
         '
@@ -123,8 +123,8 @@ Partial Class Ovals
         Me.Controls.Add(Me.lblArea)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.lblCircumference)
-        Me.Controls.Add(Me.Command1)
-        Me.Controls.Add(Me.Command2)
+        Me.Controls.Add(Me.btnCompute)
+        Me.Controls.Add(Me.btnClear)
         Me.Name = "Ovals"
         Me.Size = New System.Drawing.Size(495, 270)
         Me.ResumeLayout(False)
@@ -139,6 +139,6 @@ Partial Class Ovals
     Public WithEvents lblArea As System.Windows.Forms.Label
     Public WithEvents Label4 As System.Windows.Forms.Label
     Public WithEvents lblCircumference As System.Windows.Forms.Label
-    Public WithEvents Command1 As System.Windows.Forms.Button
-    Public WithEvents Command2 As System.Windows.Forms.Button
+    Public WithEvents btnCompute As System.Windows.Forms.Button
+    Public WithEvents btnClear As System.Windows.Forms.Button
 End Class

@@ -46,7 +46,7 @@ Module PBmodule
 	''' and its native buffer freed with CoTaskMemFree, so the library must allocate it that way.
 	''' </summary>
 	Declare Auto Function NormalizePath Lib "HelicalGear.dll" Alias "NORMALIZEPATH" (ByRef Path As String) As String
-	Declare Auto Function addquotes Lib "HelicalGear.dll" Alias "ADDQUOTES" (ByRef str_Renamed As String) As String
+	Declare Auto Function addquotes Lib "HelicalGear.dll" Alias "ADDQUOTES" (ByRef str As String) As String
 	Declare Auto Function FileExist Lib "HelicalGear.dll" Alias "FILEEXIST" (ByRef Path As String) As String
 	Declare Auto Sub HelicalGear Lib "HelicalGear.dll" Alias "HELICALGEAR" (ByRef NumTeeth As Double, ByRef DiametralPitch As Double, ByRef PressureAngle As Double, ByRef HelixAngle As Double, ByRef PitchDiameter As Double, ByRef Backlash As Double, ByRef ODdiameter As Double, ByRef WireSize As Double, ByRef OverwireDIM As Double, ByRef RealPitch As Double, ByRef RealTeeth As Double, ByRef RootDiameter As Double)
 	Declare Auto Function GearDoLoop Lib "HelicalGear.dll" Alias "GEARDOLOOP" (ByRef rIPArg As Double, ByRef D As Double) As Double

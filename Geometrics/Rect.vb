@@ -3,14 +3,14 @@
 ''' </summary>
 Public Class Rect
 
-    Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         sideA.Text = ""
         sideB.Text = ""
         lblDiagonal.Text = ""
         lblArea.Text = ""
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+    Private Sub btnCompute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompute.Click
         Dim a, b, diagonal, area As Double
         ' Val reads the period as the decimal point whatever the culture, and empty text as 0.
         a = Val(sideA.Text)
@@ -18,8 +18,8 @@ Public Class Rect
 
         Call Rectangle(a, b, diagonal, area)
 
-        lblDiagonal.Text = CStr(diagonal.ToString("##,###.0000"))
-        lblArea.Text = CStr(area.ToString("##,###.0000"))
+        lblDiagonal.Text = diagonal.ToString("##,###.0000")
+        lblArea.Text = area.ToString("##,###.0000")
     End Sub
 
     Private Sub Box_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sideA.KeyPress, sideB.KeyPress

@@ -29,13 +29,13 @@ Partial Class Trangle
         Me.lblArea = New System.Windows.Forms.Label
         Me.Frame1 = New System.Windows.Forms.GroupBox
         Me.Label13 = New System.Windows.Forms.Label
-        Me.Command2 = New System.Windows.Forms.Button
+        Me.btnClear = New System.Windows.Forms.Button
         Me.angleC = New System.Windows.Forms.TextBox
         Me.angleB = New System.Windows.Forms.TextBox
         Me.sidec = New System.Windows.Forms.TextBox
         Me.sideb = New System.Windows.Forms.TextBox
         Me.sidea = New System.Windows.Forms.TextBox
-        Me.Command1 = New System.Windows.Forms.Button
+        Me.btnCompute = New System.Windows.Forms.Button
         Me.btnPrint = New System.Windows.Forms.Button
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
@@ -162,19 +162,19 @@ Partial Class Trangle
         Me.Label13.Text = "After every calculation you MUST press the clear button.                           " & _
             "                                             20.0 = 20 degrees "
         '
-        'Command2
+        'btnClear
         '
-        Me.Command2.BackColor = System.Drawing.SystemColors.Control
-        Me.Command2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command2.Location = New System.Drawing.Point(313, 173)
-        Me.Command2.Name = "Command2"
-        Me.Command2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command2.Size = New System.Drawing.Size(73, 25)
-        Me.Command2.TabIndex = 37
-        Me.Command2.Text = "Clear &Fields"
-        Me.Command2.UseVisualStyleBackColor = False
+        Me.btnClear.BackColor = System.Drawing.SystemColors.Control
+        Me.btnClear.Cursor = System.Windows.Forms.Cursors.Default
+        Me.btnClear.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClear.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btnClear.Location = New System.Drawing.Point(313, 173)
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.btnClear.Size = New System.Drawing.Size(73, 25)
+        Me.btnClear.TabIndex = 37
+        Me.btnClear.Text = "Clear &Fields"
+        Me.btnClear.UseVisualStyleBackColor = False
         '
         'angleC
         '
@@ -246,19 +246,19 @@ Partial Class Trangle
         Me.sidea.Size = New System.Drawing.Size(57, 20)
         Me.sidea.TabIndex = 38
         '
-        'Command1
+        'btnCompute
         '
-        Me.Command1.BackColor = System.Drawing.SystemColors.Control
-        Me.Command1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command1.Location = New System.Drawing.Point(329, 213)
-        Me.Command1.Name = "Command1"
-        Me.Command1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command1.Size = New System.Drawing.Size(153, 33)
-        Me.Command1.TabIndex = 43
-        Me.Command1.Text = "Compute"
-        Me.Command1.UseVisualStyleBackColor = False
+        Me.btnCompute.BackColor = System.Drawing.SystemColors.Control
+        Me.btnCompute.Cursor = System.Windows.Forms.Cursors.Default
+        Me.btnCompute.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCompute.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btnCompute.Location = New System.Drawing.Point(329, 213)
+        Me.btnCompute.Name = "btnCompute"
+        Me.btnCompute.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.btnCompute.Size = New System.Drawing.Size(153, 33)
+        Me.btnCompute.TabIndex = 43
+        Me.btnCompute.Text = "Compute"
+        Me.btnCompute.UseVisualStyleBackColor = False
         '
         'btnPrint
         '
@@ -296,13 +296,13 @@ Partial Class Trangle
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.lblArea)
         Me.Controls.Add(Me.Frame1)
-        Me.Controls.Add(Me.Command2)
+        Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.angleC)
         Me.Controls.Add(Me.angleB)
         Me.Controls.Add(Me.sidec)
         Me.Controls.Add(Me.sideb)
         Me.Controls.Add(Me.sidea)
-        Me.Controls.Add(Me.Command1)
+        Me.Controls.Add(Me.btnCompute)
         Me.Name = "Trangle"
         Me.Size = New System.Drawing.Size(495, 270)
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -320,13 +320,13 @@ Partial Class Trangle
     Public WithEvents lblArea As System.Windows.Forms.Label
     Public WithEvents Frame1 As System.Windows.Forms.GroupBox
     Public WithEvents Label13 As System.Windows.Forms.Label
-    Public WithEvents Command2 As System.Windows.Forms.Button
+    Public WithEvents btnClear As System.Windows.Forms.Button
     Public WithEvents angleC As System.Windows.Forms.TextBox
     Public WithEvents angleB As System.Windows.Forms.TextBox
     Public WithEvents sidec As System.Windows.Forms.TextBox
     Public WithEvents sideb As System.Windows.Forms.TextBox
     Public WithEvents sidea As System.Windows.Forms.TextBox
-    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents btnCompute As System.Windows.Forms.Button
     Friend WithEvents btnPrint As System.Windows.Forms.Button
     Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog

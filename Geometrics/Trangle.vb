@@ -4,7 +4,7 @@ Public Class Trangle
     ''' <summary>
     ''' lblArea is not cleared; it keeps the last area until Compute overwrites it.
     ''' </summary>
-    Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         sidea.Text = ""
         sideb.Text = ""
         sidec.Text = ""
@@ -12,7 +12,7 @@ Public Class Trangle
         angleC.Text = ""
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+    Private Sub btnCompute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompute.Click
 
 
         Dim x, y, z, t1, t2, area As Double
@@ -29,12 +29,12 @@ Public Class Trangle
         ' The results overwrite the inputs with four decimals, no group separator and a period
         ' for the decimal mark; a value below 1 shows with no leading digit, e.g. 0.5 becomes
         ' ".5000".
-        sidea.Text = CStr(x.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
-        sideb.Text = CStr(y.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
-        sidec.Text = CStr(z.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
-        angleB.Text = CStr(t1.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
-        angleC.Text = CStr(t2.ToString("#.0000", Globalization.CultureInfo.InvariantCulture))
-        lblArea.Text = "The area of these triangle is " + CStr(area.ToString("##,###.000000"))
+        sidea.Text = x.ToString("#.0000", Globalization.CultureInfo.InvariantCulture)
+        sideb.Text = y.ToString("#.0000", Globalization.CultureInfo.InvariantCulture)
+        sidec.Text = z.ToString("#.0000", Globalization.CultureInfo.InvariantCulture)
+        angleB.Text = t1.ToString("#.0000", Globalization.CultureInfo.InvariantCulture)
+        angleC.Text = t2.ToString("#.0000", Globalization.CultureInfo.InvariantCulture)
+        lblArea.Text = "The area of these triangle is " + area.ToString("##,###.000000")
     End Sub
 
     Private Sub sidea_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sidea.KeyPress
@@ -45,18 +45,18 @@ Public Class Trangle
             ' '0' to '9', backspace and carriage return, and 46 is '.', so the key codes can be
             ' compared with the character code. No sign or exponent can be typed, and more than
             ' one '.' is accepted.
-            If (keyascii = CType(Keys.Back, Short)) OrElse _
-               (keyascii = CType(Keys.Enter, Short)) OrElse _
-               (keyascii = CType(Keys.D0, Short)) OrElse _
-               (keyascii = CType(Keys.D1, Short)) OrElse _
-               (keyascii = CType(Keys.D2, Short)) OrElse _
-               (keyascii = CType(Keys.D3, Short)) OrElse _
-               (keyascii = CType(Keys.D4, Short)) OrElse _
-               (keyascii = CType(Keys.D5, Short)) OrElse _
-               (keyascii = CType(Keys.D6, Short)) OrElse _
-               (keyascii = CType(Keys.D7, Short)) OrElse _
-               (keyascii = CType(Keys.D8, Short)) OrElse _
-               (keyascii = CType(Keys.D9, Short)) OrElse _
+            If (keyascii = Keys.Back) OrElse _
+               (keyascii = Keys.Enter) OrElse _
+               (keyascii = Keys.D0) OrElse _
+               (keyascii = Keys.D1) OrElse _
+               (keyascii = Keys.D2) OrElse _
+               (keyascii = Keys.D3) OrElse _
+               (keyascii = Keys.D4) OrElse _
+               (keyascii = Keys.D5) OrElse _
+               (keyascii = Keys.D6) OrElse _
+               (keyascii = Keys.D7) OrElse _
+               (keyascii = Keys.D8) OrElse _
+               (keyascii = Keys.D9) OrElse _
                (keyascii = 46) Then 'a digit, the decimal point or an editing key.
             Else
                 keyascii = 0
@@ -80,18 +80,18 @@ Public Class Trangle
         Dim keyascii As Short = Asc(e.KeyChar)
 
         Try
-            If (keyascii = CType(Keys.Back, Short)) OrElse _
-               (keyascii = CType(Keys.Enter, Short)) OrElse _
-               (keyascii = CType(Keys.D0, Short)) OrElse _
-               (keyascii = CType(Keys.D1, Short)) OrElse _
-               (keyascii = CType(Keys.D2, Short)) OrElse _
-               (keyascii = CType(Keys.D3, Short)) OrElse _
-               (keyascii = CType(Keys.D4, Short)) OrElse _
-               (keyascii = CType(Keys.D5, Short)) OrElse _
-               (keyascii = CType(Keys.D6, Short)) OrElse _
-               (keyascii = CType(Keys.D7, Short)) OrElse _
-               (keyascii = CType(Keys.D8, Short)) OrElse _
-               (keyascii = CType(Keys.D9, Short)) OrElse _
+            If (keyascii = Keys.Back) OrElse _
+               (keyascii = Keys.Enter) OrElse _
+               (keyascii = Keys.D0) OrElse _
+               (keyascii = Keys.D1) OrElse _
+               (keyascii = Keys.D2) OrElse _
+               (keyascii = Keys.D3) OrElse _
+               (keyascii = Keys.D4) OrElse _
+               (keyascii = Keys.D5) OrElse _
+               (keyascii = Keys.D6) OrElse _
+               (keyascii = Keys.D7) OrElse _
+               (keyascii = Keys.D8) OrElse _
+               (keyascii = Keys.D9) OrElse _
                (keyascii = 46) Then 'a digit, the decimal point or an editing key.
             Else
                 keyascii = 0
@@ -113,18 +113,18 @@ Public Class Trangle
         Dim keyascii As Short = Asc(e.KeyChar)
 
         Try
-            If (keyascii = CType(Keys.Back, Short)) OrElse _
-               (keyascii = CType(Keys.Enter, Short)) OrElse _
-               (keyascii = CType(Keys.D0, Short)) OrElse _
-               (keyascii = CType(Keys.D1, Short)) OrElse _
-               (keyascii = CType(Keys.D2, Short)) OrElse _
-               (keyascii = CType(Keys.D3, Short)) OrElse _
-               (keyascii = CType(Keys.D4, Short)) OrElse _
-               (keyascii = CType(Keys.D5, Short)) OrElse _
-               (keyascii = CType(Keys.D6, Short)) OrElse _
-               (keyascii = CType(Keys.D7, Short)) OrElse _
-               (keyascii = CType(Keys.D8, Short)) OrElse _
-               (keyascii = CType(Keys.D9, Short)) OrElse _
+            If (keyascii = Keys.Back) OrElse _
+               (keyascii = Keys.Enter) OrElse _
+               (keyascii = Keys.D0) OrElse _
+               (keyascii = Keys.D1) OrElse _
+               (keyascii = Keys.D2) OrElse _
+               (keyascii = Keys.D3) OrElse _
+               (keyascii = Keys.D4) OrElse _
+               (keyascii = Keys.D5) OrElse _
+               (keyascii = Keys.D6) OrElse _
+               (keyascii = Keys.D7) OrElse _
+               (keyascii = Keys.D8) OrElse _
+               (keyascii = Keys.D9) OrElse _
                (keyascii = 46) Then 'a digit, the decimal point or an editing key.
             Else
                 keyascii = 0
@@ -146,18 +146,18 @@ Public Class Trangle
         Dim keyascii As Short = Asc(e.KeyChar)
 
         Try
-            If (keyascii = CType(Keys.Back, Short)) OrElse _
-               (keyascii = CType(Keys.Enter, Short)) OrElse _
-               (keyascii = CType(Keys.D0, Short)) OrElse _
-               (keyascii = CType(Keys.D1, Short)) OrElse _
-               (keyascii = CType(Keys.D2, Short)) OrElse _
-               (keyascii = CType(Keys.D3, Short)) OrElse _
-               (keyascii = CType(Keys.D4, Short)) OrElse _
-               (keyascii = CType(Keys.D5, Short)) OrElse _
-               (keyascii = CType(Keys.D6, Short)) OrElse _
-               (keyascii = CType(Keys.D7, Short)) OrElse _
-               (keyascii = CType(Keys.D8, Short)) OrElse _
-               (keyascii = CType(Keys.D9, Short)) OrElse _
+            If (keyascii = Keys.Back) OrElse _
+               (keyascii = Keys.Enter) OrElse _
+               (keyascii = Keys.D0) OrElse _
+               (keyascii = Keys.D1) OrElse _
+               (keyascii = Keys.D2) OrElse _
+               (keyascii = Keys.D3) OrElse _
+               (keyascii = Keys.D4) OrElse _
+               (keyascii = Keys.D5) OrElse _
+               (keyascii = Keys.D6) OrElse _
+               (keyascii = Keys.D7) OrElse _
+               (keyascii = Keys.D8) OrElse _
+               (keyascii = Keys.D9) OrElse _
                (keyascii = 46) Then 'a digit, the decimal point or an editing key.
             Else
                 keyascii = 0
@@ -179,18 +179,18 @@ Public Class Trangle
         Dim keyascii As Short = Asc(e.KeyChar)
 
         Try
-            If (keyascii = CType(Keys.Back, Short)) OrElse _
-               (keyascii = CType(Keys.Enter, Short)) OrElse _
-               (keyascii = CType(Keys.D0, Short)) OrElse _
-               (keyascii = CType(Keys.D1, Short)) OrElse _
-               (keyascii = CType(Keys.D2, Short)) OrElse _
-               (keyascii = CType(Keys.D3, Short)) OrElse _
-               (keyascii = CType(Keys.D4, Short)) OrElse _
-               (keyascii = CType(Keys.D5, Short)) OrElse _
-               (keyascii = CType(Keys.D6, Short)) OrElse _
-               (keyascii = CType(Keys.D7, Short)) OrElse _
-               (keyascii = CType(Keys.D8, Short)) OrElse _
-               (keyascii = CType(Keys.D9, Short)) OrElse _
+            If (keyascii = Keys.Back) OrElse _
+               (keyascii = Keys.Enter) OrElse _
+               (keyascii = Keys.D0) OrElse _
+               (keyascii = Keys.D1) OrElse _
+               (keyascii = Keys.D2) OrElse _
+               (keyascii = Keys.D3) OrElse _
+               (keyascii = Keys.D4) OrElse _
+               (keyascii = Keys.D5) OrElse _
+               (keyascii = Keys.D6) OrElse _
+               (keyascii = Keys.D7) OrElse _
+               (keyascii = Keys.D8) OrElse _
+               (keyascii = Keys.D9) OrElse _
                (keyascii = 46) Then 'a digit, the decimal point or an editing key.
             Else
                 keyascii = 0
@@ -230,11 +230,11 @@ Public Class Trangle
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim InchX As Single
+        Dim headerHeight As Single
         Dim headerRectangle As RectangleF
         Dim mainRectangle As RectangleF
         Dim footerRectangle As RectangleF
-        Dim lineLength As Single
+        Dim bodyFontHeight As Single
         Dim lineHeight As Single
         Dim currentLine As Integer
 
@@ -244,12 +244,11 @@ Public Class Trangle
 
         Dim leftMargin As Single = 0
         Dim totalLines As Integer
-        Dim currentRight As Single = 0
-        Dim leftTop As Single = 0
-        Dim rightBottom As Single = 0
+        Dim rightMargin As Single = 0
+        Dim topMargin As Single = 0
+        Dim bottomMargin As Single = 0
         Dim frameHeight As Single = 0
         Dim frameWidth As Single = 0
-        Dim pageTitle As String
 
 
         Dim marginInfo As MarginInfo
@@ -271,29 +270,27 @@ Public Class Trangle
         e.Graphics.TranslateTransform(-marginInfo.Left, -marginInfo.Top)
 
         leftMargin = e.MarginBounds.Left
-        currentRight = e.MarginBounds.Right
-        leftTop = e.MarginBounds.Top
-        rightBottom = e.MarginBounds.Bottom
-        frameHeight = rightBottom - leftTop
-        frameWidth = currentRight - leftMargin
+        rightMargin = e.MarginBounds.Right
+        topMargin = e.MarginBounds.Top
+        bottomMargin = e.MarginBounds.Bottom
+        frameHeight = bottomMargin - topMargin
+        frameWidth = rightMargin - leftMargin
 
         ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
         ' GetHeight(e.Graphics) leaves out the page scale.
-        InchX = _headerFont.GetHeight()
-        lineLength = _bodyFont.GetHeight()
+        headerHeight = _headerFont.GetHeight()
+        bodyFontHeight = _bodyFont.GetHeight()
 
         ' The header is one header line high, the body takes the rest less one body line, and the
         ' footer is two body lines from the body's bottom. With frameHeight 900, header 28 and
-        ' body 14, the body is 858 high and the footer ends 14 below rightBottom.
-        headerRectangle = New RectangleF(leftMargin, leftTop, frameWidth, InchX)
-        mainRectangle = New RectangleF(leftMargin, headerRectangle.Bottom, frameWidth, frameHeight - headerRectangle.Height - lineLength)
-        footerRectangle = New RectangleF(leftMargin, mainRectangle.Bottom, frameWidth, lineLength * 2)
-
-        pageTitle = ""
+        ' body 14, the body is 858 high and the footer ends 14 below bottomMargin.
+        headerRectangle = New RectangleF(leftMargin, topMargin, frameWidth, headerHeight)
+        mainRectangle = New RectangleF(leftMargin, headerRectangle.Bottom, frameWidth, frameHeight - headerRectangle.Height - bodyFontHeight)
+        footerRectangle = New RectangleF(leftMargin, mainRectangle.Bottom, frameWidth, bodyFontHeight * 2)
 
         centerText(e.Graphics, reportName, _headerFont, _defaultBrush, headerRectangle)
 
-        lineHeight = lineLength
+        lineHeight = bodyFontHeight
 
         totalLines = Convert.ToInt32(mainRectangle.Height / lineHeight) - 1
         currentLine = 2

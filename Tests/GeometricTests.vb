@@ -6,10 +6,10 @@ Public Class GeometricTests
     <Fact>
     Public Sub TriangleFromTwoSidesGivesTheOthersAndTheArea()
         Dim triangle As Control = Shape("Trangle1")
-        Find(Of Button)(triangle, "Command2").PerformClick()
+        Find(Of Button)(triangle, "btnClear").PerformClick()
         Fill(Find(Of TextBox)(triangle, "sideb"), "3")
         Fill(Find(Of TextBox)(triangle, "sidec"), "4")
-        Find(Of Button)(triangle, "Command1").PerformClick()
+        Find(Of Button)(triangle, "btnCompute").PerformClick()
 
         Assert.Equal("5.0000", Find(Of TextBox)(triangle, "sidea").Text)
         Assert.Equal("36.8699", Find(Of TextBox)(triangle, "angleB").Text)
@@ -20,11 +20,11 @@ Public Class GeometricTests
     <Fact>
     Public Sub ComputingAgainReadsTheShownSidesBack()
         Dim triangle As Control = Shape("Trangle1")
-        Find(Of Button)(triangle, "Command2").PerformClick()
+        Find(Of Button)(triangle, "btnClear").PerformClick()
         Fill(Find(Of TextBox)(triangle, "sideb"), "3000")
         Fill(Find(Of TextBox)(triangle, "sidec"), "4000")
-        Find(Of Button)(triangle, "Command1").PerformClick()
-        Find(Of Button)(triangle, "Command1").PerformClick()
+        Find(Of Button)(triangle, "btnCompute").PerformClick()
+        Find(Of Button)(triangle, "btnCompute").PerformClick()
 
         Assert.Equal("5000.0000", Find(Of TextBox)(triangle, "sidea").Text)
         Assert.Equal("3000.0000", Find(Of TextBox)(triangle, "sideb").Text)
@@ -33,10 +33,10 @@ Public Class GeometricTests
     <Fact>
     Public Sub TriangleFromTheHypotenuseAndAnAngle()
         Dim triangle As Control = Shape("Trangle1")
-        Find(Of Button)(triangle, "Command2").PerformClick()
+        Find(Of Button)(triangle, "btnClear").PerformClick()
         Fill(Find(Of TextBox)(triangle, "sidea"), "5")
         Fill(Find(Of TextBox)(triangle, "angleC"), "53.1301")
-        Find(Of Button)(triangle, "Command1").PerformClick()
+        Find(Of Button)(triangle, "btnCompute").PerformClick()
 
         Assert.Equal("3.0000", Find(Of TextBox)(triangle, "sideb").Text)
         Assert.Equal("4.0000", Find(Of TextBox)(triangle, "sidec").Text)
@@ -47,7 +47,7 @@ Public Class GeometricTests
     Public Sub ClearFieldsEmptiesTheBoxes()
         Dim triangle As Control = Shape("Trangle1")
         Fill(Find(Of TextBox)(triangle, "sideb"), "3")
-        Find(Of Button)(triangle, "Command2").PerformClick()
+        Find(Of Button)(triangle, "btnClear").PerformClick()
 
         Assert.Equal("", Find(Of TextBox)(triangle, "sideb").Text)
     End Sub
@@ -57,7 +57,7 @@ Public Class GeometricTests
         Dim rectangle As Control = Shape("Rect1")
         Fill(Find(Of TextBox)(rectangle, "sideA"), "3")
         Fill(Find(Of TextBox)(rectangle, "sideB"), "4")
-        Find(Of Button)(rectangle, "Command1").PerformClick()
+        Find(Of Button)(rectangle, "btnCompute").PerformClick()
 
         Assert.Equal("5.0000", Find(Of Label)(rectangle, "lblDiagonal").Text)
         Assert.Equal("12.0000", Find(Of Label)(rectangle, "lblArea").Text)
@@ -68,7 +68,7 @@ Public Class GeometricTests
         Dim oval As Control = Shape("Ovals1")
         Fill(Find(Of TextBox)(oval, "radiusA"), "3")
         Fill(Find(Of TextBox)(oval, "radiusB"), "2")
-        Find(Of Button)(oval, "Command1").PerformClick()
+        Find(Of Button)(oval, "btnCompute").PerformClick()
 
         Assert.Equal("18.8496", Find(Of Label)(oval, "lblArea").Text)
         Assert.Equal("15.8654", Find(Of Label)(oval, "lblCircumference").Text)
@@ -79,9 +79,9 @@ Public Class GeometricTests
     <InlineData("area", "3.14159265")>
     Public Sub CircleFromAnyOneOfItsMeasures(ByVal given As String, ByVal value As String)
         Dim circle As Control = Shape("Circle1")
-        Find(Of Button)(circle, "Command2").PerformClick()
+        Find(Of Button)(circle, "btnClear").PerformClick()
         Fill(Find(Of TextBox)(circle, given), value)
-        Find(Of Button)(circle, "Command1").PerformClick()
+        Find(Of Button)(circle, "btnCompute").PerformClick()
 
         Assert.Equal("2.0000", Find(Of TextBox)(circle, "diameter").Text)
         Assert.Equal("1.0000", Find(Of TextBox)(circle, "radius").Text)
