@@ -26,7 +26,7 @@ Public Class Cone
 
     Private Sub btnCone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCone.Click
         Dim Answer As Double
-        Dim radius As Double
+        Dim diameter As Double
         Dim height As Double
         Dim VolumeWeightConstant As Double
 
@@ -76,17 +76,17 @@ Public Class Cone
         End Select
 
         ' assign string values to numeric values
-        radius = Val(txtConeDiameter.Text)
+        diameter = Val(txtConeDiameter.Text)
         height = Val(txtConeHieght.Text)
 
         ' When either value is 0, Answer keeps its default of 0 and the label shows ".000  US
         ' pounds", since the # placeholders drop the leading zero.
-        If radius = 0 Or height = 0 Then
+        If diameter = 0 Or height = 0 Then
             'do nothing
         Else
             Label24.Text = ""
             'Call cone weight procedure
-            Answer = ConeWieght(radius, height, VolumeWeightConstant)
+            Answer = ConeWieght(diameter, height, VolumeWeightConstant)
         End If
 
         ' The format groups thousands and keeps three decimals, for example 1234.5 shows as

@@ -20,7 +20,7 @@ Partial Class HollowSphere
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HollowSphere))
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnCalculate = New System.Windows.Forms.Button
         Me.cboHollowSphere = New System.Windows.Forms.ComboBox
         Me.Label22 = New System.Windows.Forms.Label
         Me.txtHSidiameter = New System.Windows.Forms.TextBox
@@ -36,19 +36,19 @@ Partial Class HollowSphere
         Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog
         Me.SuspendLayout()
         '
-        'Button1
+        'btnCalculate
         '
-        Me.Button1.BackColor = System.Drawing.SystemColors.Control
-        Me.Button1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Button1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button1.Location = New System.Drawing.Point(232, 113)
-        Me.Button1.Name = "Button1"
-        Me.Button1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Button1.Size = New System.Drawing.Size(64, 25)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "&Calculate"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btnCalculate.BackColor = System.Drawing.SystemColors.Control
+        Me.btnCalculate.Cursor = System.Windows.Forms.Cursors.Default
+        Me.btnCalculate.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCalculate.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btnCalculate.Location = New System.Drawing.Point(232, 113)
+        Me.btnCalculate.Name = "btnCalculate"
+        Me.btnCalculate.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.btnCalculate.Size = New System.Drawing.Size(64, 25)
+        Me.btnCalculate.TabIndex = 3
+        Me.btnCalculate.Text = "&Calculate"
+        Me.btnCalculate.UseVisualStyleBackColor = False
         '
         'cboHollowSphere
         '
@@ -190,7 +190,7 @@ Partial Class HollowSphere
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.btnPrint)
         Me.Controls.Add(Me.lbl_Inches)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnCalculate)
         Me.Controls.Add(Me.cboHollowSphere)
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.txtHSidiameter)
@@ -204,7 +204,7 @@ Partial Class HollowSphere
         Me.PerformLayout()
 
     End Sub
-    Public WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents btnCalculate As System.Windows.Forms.Button
     Public WithEvents cboHollowSphere As System.Windows.Forms.ComboBox
     Public WithEvents Label22 As System.Windows.Forms.Label
     Public WithEvents txtHSidiameter As System.Windows.Forms.TextBox

@@ -34,7 +34,7 @@ Public Class HollowSphere
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         If txtHSodiameter.Text = vbNullString Or txtHSidiameter.Text = vbNullString Then
             MessageBox.Show("All fields MUST be filled with a numeric value")
             Exit Sub
@@ -75,18 +75,18 @@ Public Class HollowSphere
             Case 14  'Zinc
                 Spheredensity = 0.257
         End Select
-        Dim x As Double
+        Dim answer As Double
         Dim HSod As Double = Val(txtHSodiameter.Text)
         Dim HSid As Double = Val(txtHSidiameter.Text)
-        ' If either diameter reads as zero, x keeps its default of 0. The label then shows ".000
-        ' US pounds", because the format prints no leading zero.
+        ' If either diameter reads as zero, answer keeps its default of 0. The label then shows
+        ' ".000 US pounds", because the format prints no leading zero.
         If HSod = 0 Or HSid = 0 Then
         Else
             Label19.Text = ("")
-            x = HollowSphereWieght(HSod, HSid, Spheredensity)
+            answer = HollowSphereWieght(HSod, HSid, Spheredensity)
         End If
         ' Example: 1234.5 prints as "1,234.500  US pounds".
-        Label19.Text = x.ToString("##,###.000") & "  US pounds"
+        Label19.Text = answer.ToString("##,###.000") & "  US pounds"
     End Sub
 
     Private Sub txtHSidiameter_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHSidiameter.KeyPress
@@ -203,9 +203,8 @@ Public Class HollowSphere
         Dim mainRegion As RectangleF
         Dim printingFooter As RectangleF
         '*********** Footer Print Region ********
-        Dim footerString As String
-        Dim m_hgt As Single
-        Dim m_wid As Single
+        Dim headerHeight As Single
+        Dim bodyFontHeight As Single
         Dim lineHeight As Single
         Dim linesPerPage As Integer
         Dim currentLine As Integer
@@ -215,16 +214,16 @@ Public Class HollowSphere
         printAreaWidth = 0.0
 
 
-        Dim dpi As IntPtr
+        Dim hdc As IntPtr
         Dim marginInf As MarginInfo
 
         ' The device context must be released before anything else draws on this Graphics. The
         ' Finally block releases it even if MarginInfo throws.
-        dpi = e.Graphics.GetHdc
+        hdc = e.Graphics.GetHdc
         Try
-            marginInf = New MarginInfo(dpi.ToInt32)
+            marginInf = New MarginInfo(hdc.ToInt32)
         Finally
-            e.Graphics.ReleaseHdc(dpi)
+            e.Graphics.ReleaseHdc(hdc)
         End Try
 
         ' MarginBounds comes in hundredths of an inch. With these page settings, one drawing unit
@@ -243,25 +242,24 @@ Public Class HollowSphere
         '**** Get Height from font *********
         ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
         ' GetHeight(e.Graphics) leaves out the page scale.
-        m_hgt = _headerFont.GetHeight()
+        headerHeight = _headerFont.GetHeight()
         '***** Get the per size point ******
-        m_wid = _bodyFont.GetHeight()
-        headerRegion = New RectangleF(leftMargin, topMargin, printAreaWidth, m_hgt)
+        bodyFontHeight = _bodyFont.GetHeight()
+        headerRegion = New RectangleF(leftMargin, topMargin, printAreaWidth, headerHeight)
 
         '************ MAIN REGION *************
-        mainRegion = New RectangleF(leftMargin, headerRegion.Bottom, printAreaWidth, printAreaHeight - headerRegion.Height - m_wid)
+        mainRegion = New RectangleF(leftMargin, headerRegion.Bottom, printAreaWidth, printAreaHeight - headerRegion.Height - bodyFontHeight)
 
 
         '************* Footer REGION ****************
-        printingFooter = New RectangleF(leftMargin, mainRegion.Bottom, printAreaWidth, m_wid * 2)
+        printingFooter = New RectangleF(leftMargin, mainRegion.Bottom, printAreaWidth, bodyFontHeight * 2)
 
         '****** Print Header Area ***************
-        footerString = ""
         centerText(e.Graphics, HeaderString, _headerFont, _defaultBrush, headerRegion)
 
 
         '**** Print the data *********
-        lineHeight = m_wid
+        lineHeight = bodyFontHeight
         '***** Check font heights and line per page Calc ******
         linesPerPage = Convert.ToInt32(mainRegion.Height / lineHeight) - 1
 

@@ -26,7 +26,7 @@ Partial Class Rect
         Me.Materials = New System.Windows.Forms.ComboBox()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
-        Me.Command3 = New System.Windows.Forms.Button()
+        Me.btnCalculate = New System.Windows.Forms.Button()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -120,19 +120,19 @@ Partial Class Rect
         Me.Label18.Text = "Width"
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'Command3
+        'btnCalculate
         '
-        Me.Command3.BackColor = System.Drawing.SystemColors.Control
-        Me.Command3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command3.Location = New System.Drawing.Point(223, 117)
-        Me.Command3.Name = "Command3"
-        Me.Command3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command3.Size = New System.Drawing.Size(69, 22)
-        Me.Command3.TabIndex = 4
-        Me.Command3.Text = "&Calculate"
-        Me.Command3.UseVisualStyleBackColor = False
+        Me.btnCalculate.BackColor = System.Drawing.SystemColors.Control
+        Me.btnCalculate.Cursor = System.Windows.Forms.Cursors.Default
+        Me.btnCalculate.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCalculate.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btnCalculate.Location = New System.Drawing.Point(223, 117)
+        Me.btnCalculate.Name = "btnCalculate"
+        Me.btnCalculate.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.btnCalculate.Size = New System.Drawing.Size(69, 22)
+        Me.btnCalculate.TabIndex = 4
+        Me.btnCalculate.Text = "&Calculate"
+        Me.btnCalculate.UseVisualStyleBackColor = False
         '
         'Label17
         '
@@ -225,7 +225,7 @@ Partial Class Rect
         Me.Controls.Add(Me.Materials)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label18)
-        Me.Controls.Add(Me.Command3)
+        Me.Controls.Add(Me.btnCalculate)
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Label6)
@@ -241,7 +241,7 @@ Partial Class Rect
     Public WithEvents Materials As System.Windows.Forms.ComboBox
     Public WithEvents Label16 As System.Windows.Forms.Label
     Public WithEvents Label18 As System.Windows.Forms.Label
-    Public WithEvents Command3 As System.Windows.Forms.Button
+    Public WithEvents btnCalculate As System.Windows.Forms.Button
     Public WithEvents Label17 As System.Windows.Forms.Label
     Public WithEvents Label14 As System.Windows.Forms.Label
     Public WithEvents Label6 As System.Windows.Forms.Label

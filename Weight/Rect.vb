@@ -24,15 +24,15 @@ Public Class Rect
         Materials.Items.Add("Steel Carbon")
         Materials.Items.Add("Titanium")
         Materials.Items.Add("Zinc")
-        ' Selects "Steel Carbon". The Select Case in Command3_Click maps indices to densities by
+        ' Selects "Steel Carbon". The Select Case in btnCalculate_Click maps indices to densities by
         ' this exact Add order, so inserting, removing or reordering an item here shifts every
         ' material after it.
         Materials.SelectedIndex = 12
     End Sub
 
-    Private Sub Command3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command3.Click
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Dim answer, depthValue, lengthValue, wideValue As Double
-        Dim units As Double
+        Dim density As Double
 
         ' In VB a string compared with Nothing is treated as "", so this catches empty boxes. Or
         ' evaluates all three tests, which is harmless here.
@@ -41,38 +41,38 @@ Public Class Rect
             Exit Sub
         End If
 
-        ' With no selection (-1) or an index outside 0 to 14, units keeps its default of 0.
+        ' With no selection (-1) or an index outside 0 to 14, density keeps its default of 0.
         Select Case Materials.SelectedIndex
             Case 0
-                units = (0.09749999) 'aluminum
+                density = (0.09749999) 'aluminum
             Case 1
-                units = (0.3048)  'brass
+                density = (0.3048)  'brass
             Case 2
-                units = (0.3171)  'bronze
+                density = (0.3171)  'bronze
             Case 3
-                units = (0.321)  'copper
+                density = (0.321)  'copper
             Case 4
-                units = (0.09375)  'glass
+                density = (0.09375)  'glass
             Case 5
-                units = (0.6969)  'gold
+                density = (0.6969)  'gold
             Case 6
-                units = (0.279)  'iron
+                density = (0.279)  'iron
             Case 7
-                units = (0.4096)  'lead
+                density = (0.4096)  'lead
             Case 8
-                units = (0.0628)  'magnesium
+                density = (0.0628)  'magnesium
             Case 9
-                units = (0.041876)  'nylon
+                density = (0.041876)  'nylon
             Case 10
-                units = (0.378)  'silver
+                density = (0.378)  'silver
             Case 11
-                units = (0.29)  'ss
+                density = (0.29)  'ss
             Case 12
-                units = (0.284)   ' Steel Carbon
+                density = (0.284)   ' Steel Carbon
             Case 13
-                units = (0.1621)  ' titanium
+                density = (0.1621)  ' titanium
             Case 14
-                units = (0.257)  ' zinc
+                density = (0.257)  ' zinc
         End Select
 
         ' Val reads the leading numeric part and always uses "." as the decimal point, whatever
@@ -85,7 +85,7 @@ Public Class Rect
         ' shows ".00  US pounds".
         If depthValue <> Nothing AndAlso lengthValue <> Nothing AndAlso wideValue <> Nothing Then
             Label16.Text = ""
-            answer = PBmodule.RectWieght(units, wideValue, lengthValue, depthValue)
+            answer = PBmodule.RectWieght(density, wideValue, lengthValue, depthValue)
         End If
 
         ' The format groups thousands and keeps two decimals, so 1234.5 shows as "1,234.50".
@@ -204,7 +204,7 @@ Public Class Rect
         Dim bounds As Rectangle
 
         Dim lineCount As Integer
-        Dim y, lineHeight As Single, screenH As IntPtr
+        Dim y, lineHeight As Single, hdc As IntPtr
         Dim headerHeight As Single
         Dim footerText As String
 
@@ -220,14 +220,14 @@ Public Class Rect
         Dim m As MarginInfo
 
         ' get the hDC from PrintPageEventArgs, and create a MarginInfo class
-        screenH = e.Graphics.GetHdc
+        hdc = e.Graphics.GetHdc
         ' The Graphics cannot draw while its hDC is held, so the handle is released before any
         ' unit or transform change.
         Try
-            m = New MarginInfo(screenH.ToInt32)
+            m = New MarginInfo(hdc.ToInt32)
         Finally
             ' and always release your hDC ..
-            e.Graphics.ReleaseHdc(screenH)
+            e.Graphics.ReleaseHdc(hdc)
         End Try
 
 

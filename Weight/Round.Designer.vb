@@ -30,7 +30,7 @@ Partial Class Round
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Round))
 		Me.Label4 = New System.Windows.Forms.Label
 		Me.Label2 = New System.Windows.Forms.Label
-		Me.Command1 = New System.Windows.Forms.Button
+		Me.btnCalculate = New System.Windows.Forms.Button
 		Me.Label3 = New System.Windows.Forms.Label
 		Me.Materials = New System.Windows.Forms.ComboBox
 		Me.Label1 = New System.Windows.Forms.Label
@@ -72,19 +72,19 @@ Partial Class Round
 		Me.Label2.Text = "Outside Diameter"
 		Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 		'
-		'Command1
+		'btnCalculate
 		'
-		Me.Command1.BackColor = System.Drawing.SystemColors.Control
-		Me.Command1.Cursor = System.Windows.Forms.Cursors.Default
-		Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Command1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.Command1.Location = New System.Drawing.Point(225, 122)
-		Me.Command1.Name = "Command1"
-		Me.Command1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Command1.Size = New System.Drawing.Size(71, 22)
-		Me.Command1.TabIndex = 3
-		Me.Command1.Text = "&Calculate"
-		Me.Command1.UseVisualStyleBackColor = False
+		Me.btnCalculate.BackColor = System.Drawing.SystemColors.Control
+		Me.btnCalculate.Cursor = System.Windows.Forms.Cursors.Default
+		Me.btnCalculate.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.btnCalculate.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.btnCalculate.Location = New System.Drawing.Point(225, 122)
+		Me.btnCalculate.Name = "btnCalculate"
+		Me.btnCalculate.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.btnCalculate.Size = New System.Drawing.Size(71, 22)
+		Me.btnCalculate.TabIndex = 3
+		Me.btnCalculate.Text = "&Calculate"
+		Me.btnCalculate.UseVisualStyleBackColor = False
 		'
 		'Label3
 		'
@@ -201,7 +201,7 @@ Partial Class Round
 		Me.Controls.Add(Me.Length)
 		Me.Controls.Add(Me.Label4)
 		Me.Controls.Add(Me.Label2)
-		Me.Controls.Add(Me.Command1)
+		Me.Controls.Add(Me.btnCalculate)
 		Me.Controls.Add(Me.Label3)
 		Me.Controls.Add(Me.Materials)
 		Me.Controls.Add(Me.Label1)
@@ -214,7 +214,7 @@ Partial Class Round
 #End Region 
 	Public WithEvents Label4 As System.Windows.Forms.Label
 	Public WithEvents Label2 As System.Windows.Forms.Label
-	Public WithEvents Command1 As System.Windows.Forms.Button
+	Public WithEvents btnCalculate As System.Windows.Forms.Button
 	Public WithEvents Label3 As System.Windows.Forms.Label
 	Public WithEvents Materials As System.Windows.Forms.ComboBox
 	Public WithEvents Label1 As System.Windows.Forms.Label

@@ -32,15 +32,14 @@ Public Class Round
         Materials.Items.Add("Titanium")
         Materials.Items.Add("Zinc")
         ' Index 12 is "Steel Carbon", the default material. The order of the items above must stay
-        ' in step with the Select Case in Command1_Click.
+        ' in step with the Select Case in btnCalculate_Click.
         Materials.SelectedIndex = 12
 
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        Dim RoundDiameter, RoundLength, RW As Double
-        Dim PI As Double = 4 * Math.Atan(1)
+        Dim RoundDiameter, RoundLength, RoundWeight As Double
 
         ' In Visual Basic a string compared with Nothing counts as equal when it is empty, so a
         ' blank field stops the calculation here.
@@ -75,11 +74,11 @@ Public Class Round
         RoundDiameter = Val(Diameter.Text)
         RoundLength = Val(Length.Text)
 
-        RW = PBmodule.RoundWieght(MaterialWeight, RoundDiameter, RoundLength)
+        RoundWeight = PBmodule.RoundWieght(MaterialWeight, RoundDiameter, RoundLength)
 
         ' The # placeholders drop a leading zero. For example, 1234.5 shows as "1,234.50" and 0.5
         ' shows as ".50".
-        Label4.Text = RW.ToString("##,###.00") & "  US pounds"
+        Label4.Text = RoundWeight.ToString("##,###.00") & "  US pounds"
 
     End Sub
 
@@ -157,26 +156,25 @@ Public Class Round
         Dim _bottomMargin As Single = 0.0F
         Dim _mainBodyBounds As RectangleF
         Dim _maxTextWidth As Single = 0.0F
-        Dim _maxTextHeight As Single
+        Dim _headerFontHeight As Single
         Dim _maxBodyHeight As Single = 0.0F
-        Dim _buf As IntPtr
+        Dim _hdc As IntPtr
         Dim _bodyFontHieght As Single
         Dim _marginInfo As MarginInfo
         Dim _pageHeader As RectangleF
         Dim _pageFooter As RectangleF
-        Dim _footer As String = ""
 
         '' We want the font height in 1/100 of an inch which is the
         '' units that we are working in.
         '' The printer dc gives us the height in pixels
         '' So we use GetDeviceCaps to convert the pixels to 1/100" (not 1/1440 as listed in the MS Help file)
-        _buf = e.Graphics.GetHdc ' The graphic object returns it's dc
+        _hdc = e.Graphics.GetHdc ' The graphic object returns it's dc
         Try
-            _marginInfo = New MarginInfo(_buf.ToInt32)
+            _marginInfo = New MarginInfo(_hdc.ToInt32)
         Finally
             ' The dc has to be released before the Graphics object is used again. The Finally
             ' makes sure it is released even if reading it fails.
-            e.Graphics.ReleaseHdc(_buf) ' release the dc
+            e.Graphics.ReleaseHdc(_hdc) ' release the dc
         End Try
 
         '' Since we are using the measurement in 1/100 inch then we need
@@ -199,10 +197,10 @@ Public Class Round
         '' Set the header height, body font size and the page areas.
         ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
         ' GetHeight(e.Graphics) leaves out the page scale.
-        _maxTextHeight = _headerFont.GetHeight()
+        _headerFontHeight = _headerFont.GetHeight()
         _bodyFontHieght = _bodyFont.GetHeight()
 
-        _pageHeader = New RectangleF(_leftMargin, _topMargin, _maxTextWidth, _maxTextHeight)
+        _pageHeader = New RectangleF(_leftMargin, _topMargin, _maxTextWidth, _headerFontHeight)
         ' The body gets whatever height is left after the header and one body line. The footer
         ' sits below it and is two body lines tall.
         _mainBodyBounds = New RectangleF(_leftMargin, _pageHeader.Bottom, _maxTextWidth, _maxBodyHeight - _pageHeader.Height - _bodyFontHieght)

@@ -139,7 +139,7 @@ Public Class Sphere
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim text As String = "KM Gear Calculator - Weight Calculator for Sphere"
-        Dim fontHeight As Single
+        Dim headerFontHeight As Single
         Dim lineHeight As Single
         Dim contentHeight As Single = 0
         Dim contentTop As Single = 0
@@ -153,17 +153,16 @@ Public Class Sphere
         Dim content As RectangleF
         Dim footer As RectangleF
         Dim pageMargins As MarginInfo
-        Dim i As IntPtr
-        Dim bodyText As String
+        Dim hdc As IntPtr
 
         ' Get the printer's margin information
-        i = e.Graphics.GetHdc()
+        hdc = e.Graphics.GetHdc()
         Try
-            pageMargins = New MarginInfo(i.ToInt32)
+            pageMargins = New MarginInfo(hdc.ToInt32)
         Finally
             ' While the HDC is held, other calls on this Graphics fail, so it is released before
             ' any drawing.
-            e.Graphics.ReleaseHdc(i)
+            e.Graphics.ReleaseHdc(hdc)
         End Try
 
         ' Set up some translations to make the rest of the code clearer.
@@ -185,13 +184,13 @@ Public Class Sphere
         ' Calculate sizes.
         ' The fonts are in World units, so GetHeight() is their height in page units as well; Mono's
         ' GetHeight(e.Graphics) leaves out the page scale.
-        fontHeight = _headerFont.GetHeight()
+        headerFontHeight = _headerFont.GetHeight()
         lineHeight = _bodyFont.GetHeight()
 
         ' Create rectangles for the three sections of the page that we want 
         ' to print.
         header = New RectangleF(contentLeft, _
-           contentTop, contentWidth, fontHeight)
+           contentTop, contentWidth, headerFontHeight)
         ' The content area stops one body line above contentBottom. The two-line footer starts
         ' there, so it reaches one line below contentBottom.
         content = New RectangleF(contentLeft, _
@@ -199,8 +198,6 @@ Public Class Sphere
            header.Height - lineHeight)
         footer = New RectangleF(contentLeft, content.Bottom, contentWidth, _
             (lineHeight * 2))
-
-        bodyText = ""
 
         ' Center our text on the drawing area.
         centerText(e.Graphics, text, _headerFont, _defaultBrush, header)

@@ -25,7 +25,7 @@ Partial Class Tube
         Me.Inside = New System.Windows.Forms.TextBox
         Me.Label11 = New System.Windows.Forms.Label
         Me.Label13 = New System.Windows.Forms.Label
-        Me.Command4 = New System.Windows.Forms.Button
+        Me.btnCalculate = New System.Windows.Forms.Button
         Me.Label12 = New System.Windows.Forms.Label
         Me.Materials = New System.Windows.Forms.ComboBox
         Me.Label9 = New System.Windows.Forms.Label
@@ -108,19 +108,19 @@ Partial Class Tube
         Me.Label13.Text = "Outside Diameter"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'Command4
+        'btnCalculate
         '
-        Me.Command4.BackColor = System.Drawing.SystemColors.Control
-        Me.Command4.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command4.Location = New System.Drawing.Point(226, 123)
-        Me.Command4.Name = "Command4"
-        Me.Command4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command4.Size = New System.Drawing.Size(64, 25)
-        Me.Command4.TabIndex = 4
-        Me.Command4.Text = "&Calculate"
-        Me.Command4.UseVisualStyleBackColor = False
+        Me.btnCalculate.BackColor = System.Drawing.SystemColors.Control
+        Me.btnCalculate.Cursor = System.Windows.Forms.Cursors.Default
+        Me.btnCalculate.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCalculate.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btnCalculate.Location = New System.Drawing.Point(226, 123)
+        Me.btnCalculate.Name = "btnCalculate"
+        Me.btnCalculate.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.btnCalculate.Size = New System.Drawing.Size(64, 25)
+        Me.btnCalculate.TabIndex = 4
+        Me.btnCalculate.Text = "&Calculate"
+        Me.btnCalculate.UseVisualStyleBackColor = False
         '
         'Label12
         '
@@ -224,7 +224,7 @@ Partial Class Tube
         Me.Controls.Add(Me.Inside)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Label13)
-        Me.Controls.Add(Me.Command4)
+        Me.Controls.Add(Me.btnCalculate)
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.Materials)
         Me.Controls.Add(Me.Label9)
@@ -240,7 +240,7 @@ Partial Class Tube
     Public WithEvents Inside As System.Windows.Forms.TextBox
     Public WithEvents Label11 As System.Windows.Forms.Label
     Public WithEvents Label13 As System.Windows.Forms.Label
-    Public WithEvents Command4 As System.Windows.Forms.Button
+    Public WithEvents btnCalculate As System.Windows.Forms.Button
     Public WithEvents Label12 As System.Windows.Forms.Label
     Public WithEvents Materials As System.Windows.Forms.ComboBox
     Public WithEvents Label9 As System.Windows.Forms.Label

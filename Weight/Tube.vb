@@ -32,9 +32,9 @@ Public Class Tube
     End Sub
 
 
-    Private Sub Command4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command4.Click
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Dim densityFactor As Double
-        Dim outsideDiameter, lenght, ID As Double
+        Dim outsideDiameter, tubeLength, insideDiameter As Double
 
         ' In VB, comparing a string to Nothing is also true for "", so this catches empty boxes as
         ' well as unset ones.
@@ -83,11 +83,11 @@ Public Class Tube
         ' Val reads only up to the first character it cannot use and always takes "." as the
         ' decimal point, whatever the culture. For example, "1.5.2" gives 1.5.
         outsideDiameter = Val(ODiameter.Text)  'convert text into a number
-        lenght = Val(Length.Text)
-        ID = Val(Inside.Text)
+        tubeLength = Val(Length.Text)
+        insideDiameter = Val(Inside.Text)
 
         Dim TubeWeight As Double
-        TubeWeight = PBmodule.TubeWieght(densityFactor, outsideDiameter, ID, lenght)
+        TubeWeight = PBmodule.TubeWieght(densityFactor, outsideDiameter, insideDiameter, tubeLength)
         ' Digits marked # are optional, so 1234.5 shows as "1,234.50" and 0.5 shows as ".50".
         Label11.Text = TubeWeight.ToString("##,###.00") & "  US pounds"
     End Sub
