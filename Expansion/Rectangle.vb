@@ -7,7 +7,7 @@ Public Class Rectangle
         FillMaterials(Materials)
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Expand(Materials, StartTemp, FinalTemp, {Wide, Length, Depth}, {lblWide, lblLength, lblDepth})
     End Sub
 

@@ -16,7 +16,7 @@ Partial Class Round
         Me.FinalTemp = New System.Windows.Forms.TextBox
         Me.Label5 = New System.Windows.Forms.Label
         Me.Materials = New System.Windows.Forms.ComboBox
-        Me.Command1 = New System.Windows.Forms.Button
+        Me.btnCalculate = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'Label1
@@ -129,15 +129,15 @@ Partial Class Round
         Me.Materials.Name = "Materials"
         Me.Materials.TabIndex = 11
         '
-        'Command1
+        'btnCalculate
         '
-        Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command1.Location = New System.Drawing.Point(270, 136)
-        Me.Command1.Size = New System.Drawing.Size(71, 22)
-        Me.Command1.Text = "&Calculate"
-        Me.Command1.UseVisualStyleBackColor = False
-        Me.Command1.Name = "Command1"
-        Me.Command1.TabIndex = 12
+        Me.btnCalculate.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCalculate.Location = New System.Drawing.Point(270, 136)
+        Me.btnCalculate.Size = New System.Drawing.Size(71, 22)
+        Me.btnCalculate.Text = "&Calculate"
+        Me.btnCalculate.UseVisualStyleBackColor = False
+        Me.btnCalculate.Name = "btnCalculate"
+        Me.btnCalculate.TabIndex = 12
         '
         'Round
         '
@@ -155,7 +155,7 @@ Partial Class Round
         Me.Controls.Add(Me.FinalTemp)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Materials)
-        Me.Controls.Add(Me.Command1)
+        Me.Controls.Add(Me.btnCalculate)
         Me.Name = "Round"
         Me.Size = New System.Drawing.Size(415, 265)
         Me.ResumeLayout(False)
@@ -174,5 +174,5 @@ Partial Class Round
     Public WithEvents FinalTemp As System.Windows.Forms.TextBox
     Public WithEvents Label5 As System.Windows.Forms.Label
     Public WithEvents Materials As System.Windows.Forms.ComboBox
-    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents btnCalculate As System.Windows.Forms.Button
 End Class

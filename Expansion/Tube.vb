@@ -7,7 +7,7 @@ Public Class Tube
         FillMaterials(Materials)
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Expand(Materials, StartTemp, FinalTemp, {ODiameter, Inside, Length}, {lblODiameter, lblInside, lblLength})
     End Sub
 

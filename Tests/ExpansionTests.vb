@@ -10,7 +10,7 @@ Public Class ExpansionTests
         Fill(Find(Of TextBox)(round, "Length"), "10")
         Fill(Find(Of TextBox)(round, "StartTemp"), "70")
         Fill(Find(Of TextBox)(round, "FinalTemp"), "170")
-        Find(Of Button)(round, "Command1").PerformClick()
+        Find(Of Button)(round, "btnCalculate").PerformClick()
 
         Assert.Equal("2.0013  inches", Find(Of Label)(round, "lblDiameter").Text)
         Assert.Equal("10.0065  inches", Find(Of Label)(round, "lblLength").Text)
@@ -26,7 +26,7 @@ Public Class ExpansionTests
         Next
         Fill(Find(Of TextBox)(shape, "FinalTemp"), "-100")
         Find(Of ComboBox)(shape, "Materials").SelectedIndex = material
-        Find(Of Button)(shape, "Command1").PerformClick()
+        Find(Of Button)(shape, "btnCalculate").PerformClick()
 
         Assert.Equal(expected, Find(Of Label)(shape, result).Text)
     End Sub
@@ -46,7 +46,7 @@ Public Class ExpansionTests
         Dim tube As Control = Calculator("Tube1")
         Find(Of TextBox)(tube, "Length").Clear()
 
-        Dim message As String = Modals(Sub() Find(Of Button)(tube, "Command1").PerformClick())
+        Dim message As String = Modals(Sub() Find(Of Button)(tube, "btnCalculate").PerformClick())
 
         Assert.Contains("All fields MUST be filled with a numeric value", message)
     End Sub
