@@ -16,8 +16,7 @@ Friend Class Cal
     ''' selected, falls to Case Else and leaves the calendar as it is.
     ''' </summary>
     Private Sub Dates_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Dates.SelectedIndexChanged
-        Dim Dates1Index As Short = Dates.SelectedIndex
-        Select Case Dates1Index
+        Select Case Dates.SelectedIndex
             Case 0
                 Calendar1.SetDate(Now)
             Case 1

@@ -435,10 +435,9 @@ L0:
         Dim header, body, pagenumber As System.Drawing.RectangleF
         Dim headerHeight, bodyHeight As Single
         Dim left, top, pageBottom, pageRight, width, height As Single
-        Dim inch As Single
+        Dim lineHeight As Single
         Dim currentLine As Integer
         Dim i As Long
-        Dim pageText As String
 
         top = 0.0 : left = 0.0 : pageBottom = 0.0 : pageRight = 0.0 : height = 0.0 : width = 0.0
 
@@ -494,17 +493,15 @@ L0:
         body = New RectangleF(left, header.Bottom, width, height - header.Height - bodyHeight)
         pagenumber = New RectangleF(left, body.Bottom, width, bodyHeight * 2)
 
-        pageText = ""
-
         ' Draw the header
         centerText(e.Graphics, HeaderText, _headerFont, _defaultBrush, header)
 
         ' Figure out the maximum number of lines the Body rectangle
         ' can hold.
-        inch = bodyHeight ' Increment this for smaller (more) lines
+        lineHeight = bodyHeight ' Increment this for smaller (more) lines
         ' For example, a body 900 units high with 20-unit lines gives 45 - 1 = 44 lines.
         ' Convert.ToInt32 rounds to the nearest whole number.
-        Dim maxLines As Integer = Convert.ToInt32(body.Height / inch) - 1
+        Dim maxLines As Integer = Convert.ToInt32(body.Height / lineHeight) - 1
 
         ' Begin just past the top of the Body, and leave 2 lines of padding
         ' from the top margin.
@@ -518,10 +515,10 @@ L0:
                 ' Get the y value of the next line - we'll do
                 ' it here so that we're sure that this position
                 ' takes into account the indentations if any.
-                currentY = getCurrentY(currentLine, body.Top, inch)
+                currentY = getCurrentY(currentLine, body.Top, lineHeight)
                 e.Graphics.DrawString(Data.ReadLine(), _bodyFont, _defaultBrush, body.Left + 160, currentY)
                 ' Increment to the next line.
-                currentY = getCurrentY(currentLine, body.Top, inch)
+                currentY = getCurrentY(currentLine, body.Top, lineHeight)
                 currentLine += 1
 
             Loop

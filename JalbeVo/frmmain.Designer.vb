@@ -22,7 +22,7 @@
 	Public ToolTip1 As System.Windows.Forms.ToolTip
 	Public WithEvents Linear As System.Windows.Forms.Button
 	Public WithEvents Geometric As System.Windows.Forms.Button
-	Public WithEvents Conversion_Renamed As System.Windows.Forms.Button
+	Public WithEvents Conversion As System.Windows.Forms.Button
 	Public WithEvents weight As System.Windows.Forms.Button
 	Public WithEvents Gear As System.Windows.Forms.Button
 	Public WithEvents Loans As System.Windows.Forms.Button
@@ -43,7 +43,7 @@
         Me.Frame1 = New System.Windows.Forms.GroupBox
         Me.Linear = New System.Windows.Forms.Button
         Me.Geometric = New System.Windows.Forms.Button
-        Me.Conversion_Renamed = New System.Windows.Forms.Button
+        Me.Conversion = New System.Windows.Forms.Button
         Me.weight = New System.Windows.Forms.Button
         Me.Gear = New System.Windows.Forms.Button
         Me.Loans = New System.Windows.Forms.Button
@@ -56,12 +56,12 @@
         Me.SkinEngine1 = New Sunisoft.IrisSkin.SkinEngine(Me)
         Me.LockIt1 = New AxVBOLock.AxLockIt
         Me.ContextMenu1 = New System.Windows.Forms.ContextMenu
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem
+        Me.mnu_Restore = New System.Windows.Forms.MenuItem
+        Me.mnu_Exit = New System.Windows.Forms.MenuItem
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenu2 = New System.Windows.Forms.ContextMenu
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem
-        Me.MenuItem4 = New System.Windows.Forms.MenuItem
+        Me.mnu_Hide = New System.Windows.Forms.MenuItem
+        Me.mnu_Close = New System.Windows.Forms.MenuItem
         Me.Frame1.SuspendLayout()
         CType(Me.LockIt1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -71,7 +71,7 @@
         Me.Frame1.BackColor = System.Drawing.SystemColors.Control
         Me.Frame1.Controls.Add(Me.Linear)
         Me.Frame1.Controls.Add(Me.Geometric)
-        Me.Frame1.Controls.Add(Me.Conversion_Renamed)
+        Me.Frame1.Controls.Add(Me.Conversion)
         Me.Frame1.Controls.Add(Me.weight)
         Me.Frame1.Controls.Add(Me.Gear)
         Me.Frame1.Controls.Add(Me.Loans)
@@ -115,19 +115,19 @@
         Me.Geometric.Text = "Geometric Calc"
         Me.Geometric.UseVisualStyleBackColor = False
         '
-        'Conversion_Renamed
+        'Conversion
         '
-        Me.Conversion_Renamed.BackColor = System.Drawing.SystemColors.Control
-        Me.Conversion_Renamed.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Conversion_Renamed.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Conversion_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Conversion_Renamed.Location = New System.Drawing.Point(8, 64)
-        Me.Conversion_Renamed.Name = "Conversion_Renamed"
-        Me.Conversion_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Conversion_Renamed.Size = New System.Drawing.Size(153, 25)
-        Me.Conversion_Renamed.TabIndex = 9
-        Me.Conversion_Renamed.Text = "Conversion Calculator"
-        Me.Conversion_Renamed.UseVisualStyleBackColor = False
+        Me.Conversion.BackColor = System.Drawing.SystemColors.Control
+        Me.Conversion.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Conversion.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Conversion.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Conversion.Location = New System.Drawing.Point(8, 64)
+        Me.Conversion.Name = "Conversion"
+        Me.Conversion.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Conversion.Size = New System.Drawing.Size(153, 25)
+        Me.Conversion.TabIndex = 9
+        Me.Conversion.Text = "Conversion Calculator"
+        Me.Conversion.UseVisualStyleBackColor = False
         '
         'weight
         '
@@ -260,18 +260,18 @@
         '
         'ContextMenu1
         '
-        Me.ContextMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem2})
+        Me.ContextMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnu_Restore, Me.mnu_Exit})
         '
-        'MenuItem1
+        'mnu_Restore
         '
-        Me.MenuItem1.DefaultItem = True
-        Me.MenuItem1.Index = 0
-        Me.MenuItem1.Text = "Restore"
+        Me.mnu_Restore.DefaultItem = True
+        Me.mnu_Restore.Index = 0
+        Me.mnu_Restore.Text = "Restore"
         '
-        'MenuItem2
+        'mnu_Exit
         '
-        Me.MenuItem2.Index = 1
-        Me.MenuItem2.Text = "Exit"
+        Me.mnu_Exit.Index = 1
+        Me.mnu_Exit.Text = "Exit"
         '
         'NotifyIcon1
         '
@@ -281,17 +281,17 @@
         '
         'ContextMenu2
         '
-        Me.ContextMenu2.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem3, Me.MenuItem4})
+        Me.ContextMenu2.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnu_Hide, Me.mnu_Close})
         '
-        'MenuItem3
+        'mnu_Hide
         '
-        Me.MenuItem3.Index = 0
-        Me.MenuItem3.Text = "Hide"
+        Me.mnu_Hide.Index = 0
+        Me.mnu_Hide.Text = "Hide"
         '
-        'MenuItem4
+        'mnu_Close
         '
-        Me.MenuItem4.Index = 1
-        Me.MenuItem4.Text = "Exit"
+        Me.mnu_Close.Index = 1
+        Me.mnu_Close.Text = "Exit"
         '
         'frmmain
         '
@@ -321,11 +321,11 @@
     Friend WithEvents SkinEngine1 As Sunisoft.IrisSkin.SkinEngine
     Friend WithEvents LockIt1 As AxVBOLock.AxLockIt
     Friend WithEvents ContextMenu1 As System.Windows.Forms.ContextMenu
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnu_Restore As System.Windows.Forms.MenuItem
+    Friend WithEvents mnu_Exit As System.Windows.Forms.MenuItem
     Private WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenu2 As System.Windows.Forms.ContextMenu
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnu_Hide As System.Windows.Forms.MenuItem
+    Friend WithEvents mnu_Close As System.Windows.Forms.MenuItem
 #End Region
 End Class

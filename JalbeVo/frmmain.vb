@@ -20,7 +20,7 @@ Public Class frmmain
         Cal.Show()
     End Sub
 
-    Private Sub Conversion_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Conversion_Renamed.Click
+    Private Sub Conversion_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Conversion.Click
         frmConversion.Show()
 
     End Sub
@@ -164,7 +164,7 @@ Public Class frmmain
     End Sub
 
     Private Sub frmmain_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        ' Minimizing leaves only the tray icon; MenuItem1 or a double-click on the icon brings the
+        ' Minimizing leaves only the tray icon; mnu_Restore or a double-click on the icon brings the
         ' window back.
         If WindowState = FormWindowState.Minimized Then
             Me.Hide()
@@ -173,7 +173,7 @@ Public Class frmmain
     End Sub
 
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub mnu_Restore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Restore.Click
         ' The form was hidden while minimized, so Show alone would return it minimized;
         ' WindowState must be reset as well.
         Me.Show()
@@ -181,7 +181,7 @@ Public Class frmmain
 
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub mnu_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Exit.Click
         Application.Exit()
     End Sub
 
@@ -190,11 +190,11 @@ Public Class frmmain
         WindowState = FormWindowState.Normal
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+    Private Sub mnu_Hide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Hide.Click
         Me.Hide()
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+    Private Sub mnu_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Close.Click
         Me.Close()
     End Sub
 End Class

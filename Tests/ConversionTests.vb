@@ -1,6 +1,6 @@
 Public Class ConversionTests
     Private Shared Function Conversions() As Form
-        Return Open(Launcher().Conversion_Renamed, "frmConversion")
+        Return Open(Launcher().Conversion, "frmConversion")
     End Function
 
     <Theory>

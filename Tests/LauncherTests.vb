@@ -28,7 +28,7 @@ Public Class LauncherTests
         Dim launcher As JalbeVo.frmmain = Ui.Launcher()
         Dim buttons As New Dictionary(Of Button, String) From {
             {launcher.Linear, "frmExpansion"}, {launcher.Geometric, "frmGeo"},
-            {launcher.Conversion_Renamed, "frmConversion"}, {launcher.weight, "frm_Weight"},
+            {launcher.Conversion, "frmConversion"}, {launcher.weight, "frm_Weight"},
             {launcher.Gear, "frmGear"}, {launcher.Loans, "frmLoan"}, {launcher.Calendar, "Cal"},
             {launcher.btn_About, "AboutBox1"}}
         For Each button In buttons
@@ -73,10 +73,10 @@ Public Class LauncherTests
     <Fact>
     Public Sub TheTrayMenuRestoresTheHiddenLauncher()
         Dim launcher As JalbeVo.frmmain = Ui.Launcher()
-        launcher.MenuItem3.PerformClick()
+        launcher.mnu_Hide.PerformClick()
         Assert.False(launcher.Visible)
 
-        launcher.MenuItem1.PerformClick()
+        launcher.mnu_Restore.PerformClick()
 
         Assert.True(launcher.Visible)
         Assert.Equal(FormWindowState.Normal, launcher.WindowState)
